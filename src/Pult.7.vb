@@ -1,0 +1,81 @@
+Imports System.ComponentModel
+Imports System.Management
+Imports System.Runtime.InteropServices
+Imports System.io
+Imports System.IO.Ports
+Imports System.Media.SoundPlayer
+Imports System.Drawing.Drawing2D
+Imports System.Data.OleDb
+Imports System.Security.Permissions
+
+Partial Public Class Pult
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Field order and sizes must match the native Win32 structure for marshalling.
+    ''' </summary>
+    Private Structure SHFILEINFO
+
+        ' a memory location
+        Public hIcon As IntPtr
+
+        ' index of icon in image list
+        Public iIcon As Integer
+
+        ' holds various attrib regaridng the file
+        Public dwAttributes As Integer
+
+        ' the file name
+        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=260)> Public szDisplayName As String
+
+        ' windows file association description
+        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=80)> Public szTypeName As String
+    End Structure ' SHFILEINFO
+
+    Private Sub pb_Vicc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Vicc.Click
+        Viccek.Show()
+    End Sub
+
+    Private Sub pb_Vicc_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Vicc.MouseEnter
+        ' Setting AutomaticDelay also resets AutoPopDelay, so AutoPopDelay must be set after it or
+        ' it is overwritten.
+        ToolTip1.AutomaticDelay = 3000
+        ToolTip1.AutoPopDelay = 30000
+
+
+        Randomize()
+        ' Rnd returns a value in [0, 1), so i always falls in 1..V_max. For example, with V_max =
+        ' 10 and Rnd = 0.95, Int(10.5) gives 10.
+        Dim i As Integer = Int(V_max * Rnd() + 1)
+        ToolTip1.ToolTipTitle = CStr(i) & ". vicc."
+        ToolTip1.SetToolTip(pb_Vicc, Vicc(i))
+
+    End Sub
+
+    Private Sub pb_Vicc_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Vicc.MouseLeave
+        ' Restores the ToolTip default delays, because the clock label shares this ToolTip.
+        ToolTip1.AutomaticDelay = 500
+        ToolTip1.AutoPopDelay = 5000
+    End Sub
+
+    Private Sub lblÓra_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblÓra.MouseMove
+        ' The title belongs to the whole shared ToolTip, so each hover handler sets its own.
+        ToolTip1.ToolTipTitle = "A mai nap eseményei:"
+        ToolTip1.SetToolTip(lblÓra, Esemeny & ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "  További adatokért klikkelj a mai nap nevére. ->" & lblNap.Text)
+    End Sub
+
+    Private Sub lblNap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblNap.Click
+        Események.Show()
+    End Sub
+
+    Private Sub Pult_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+        If Gr = True Then
+            Dim r As Rectangle = New Rectangle(0, 0, Me.Width, Me.Height)
+            Using br As New System.Drawing.Drawing2D.LinearGradientBrush(r, col1, col2, angle)
+                e.Graphics.FillRectangle(br, r)
+            End Using
+        End If
+    End Sub
+
+
+End Class
