@@ -343,10 +343,10 @@ Partial Public Class Pult
                 For i = 0 To 9
                     Gomb_ContextMenu.Items(i).Visible = False
                 Next
-                ' InStr with vbText ignores case. Items 10 and 11 show only for drives whose
+                ' InStr with vbTextCompare ignores case. Items 10 and 11 show only for drives whose
                 ' tooltip mentions CD or DVD, and items 0–9 are hidden on this page.
-                Dim k As Integer = InStr(T_tip(Gomb), "CD", vbText)
-                Dim j As Integer = InStr(T_tip(Gomb), "DVD", vbText)
+                Dim k As Integer = InStr(T_tip(Gomb), "CD", vbTextCompare)
+                Dim j As Integer = InStr(T_tip(Gomb), "DVD", vbTextCompare)
                 If j > 0 Or k > 0 Then
                     Gomb_ContextMenu.Items(10).Visible = True
                     Gomb_ContextMenu.Items(11).Visible = True

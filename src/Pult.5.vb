@@ -3,10 +3,6 @@ Option Compare Text
 Partial Public Class Pult
      Inherits System.Windows.Forms.Form
 
-    Private Const SHGFI_ICON As Integer = &H100
-
-    Private Declare Auto Function SHGetFileInfo Lib "shell32.dll" (ByVal pszPath As String, ByVal dwFileAttributes As Integer, ByRef psfi As SHFILEINFO, ByVal cbFileInfo As Integer, ByVal uFlags As Integer) As IntPtr
-
 
     Public Sub Init()
         Dim i As Integer

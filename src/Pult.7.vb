@@ -11,27 +11,6 @@ Imports System.Security.Permissions
 Partial Public Class Pult
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Field order and sizes must match the native Win32 structure for marshalling.
-    ''' </summary>
-    Private Structure SHFILEINFO
-
-        ' a memory location
-        Public hIcon As IntPtr
-
-        ' index of icon in image list
-        Public iIcon As Integer
-
-        ' holds various attrib regaridng the file
-        Public dwAttributes As Integer
-
-        ' the file name
-        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=260)> Public szDisplayName As String
-
-        ' windows file association description
-        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=80)> Public szTypeName As String
-    End Structure ' SHFILEINFO
-
     Private Sub pb_Vicc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Vicc.Click
         Viccek.Show()
     End Sub
