@@ -284,6 +284,64 @@ Partial Public Class Pult
         Label3.Text = Total & " %"
     End Sub
 
+    Private Sub Drv_counter()
+        Dim x As Integer
+        Dim Drv As IO.DriveInfo
+        Dim Ikon, Típus As String
+        Dim Méret, Szabad, Telítettség As Double
+        ' A 0. lap meghajtónként egy gombot, egy sávot (Teli) és egy címkét (Mh_név) mutat, legfeljebb 13-at.
+        Nr(0) = Math.Min(DCount, 13) - 1
+        For x = 0 To Nr(0)
+            Drv = My.Computer.FileSystem.Drives.Item(x)
+            If Drv.DriveType = IO.DriveType.Fixed Then
+                Ikon = Windi(Drv.Name)
+            Else
+                Ikon = "\Ikon\" & Drv.DriveType.ToString & ".png"
+            End If
+            GMB(x).Image = Image.FromFile((App_path & Ikon).Replace("\", IO.Path.DirectorySeparatorChar))
+            GMB(x).Visible = True
+            Select Case Drv.DriveType
+                Case IO.DriveType.Fixed : Típus = "Merevlemez"
+                Case IO.DriveType.CDRom : Típus = "CD/DVD meghajtó"
+                Case IO.DriveType.Removable : Típus = "Cserélhető lemez"
+                Case IO.DriveType.Network : Típus = "Hálózati meghajtó"
+                Case IO.DriveType.Ram : Típus = "RAM-lemez"
+                Case Else : Típus = "Ismeretlen meghajtó"
+            End Select
+            Cél(0, x) = Drv.RootDirectory.FullName
+            Név(0, x) = Drv.Name
+            Méret = 0
+            Szabad = 0
+            Telítettség = 0
+            If Drv.IsReady Then
+                Név(0, x) = Drv.Name & " " & Drv.VolumeLabel
+                Méret = Drv.TotalSize / 1024 / 1024 / 1024
+                Szabad = Drv.AvailableFreeSpace / 1024 / 1024 / 1024
+                If Méret > 0 Then Telítettség = Math.Round(100 - (Szabad / (Méret / 100)), 2)
+                Típus = Típus & vbCrLf & "Méret = " & Math.Round(Méret) & " GByte" & vbCrLf & "Szabad = " & Math.Round(Szabad) & " GByte"
+            End If
+            T_title(x) = Név(0, x)
+            T_tip(x) = Típus
+            Teli(x).Visible = True
+            Teli(x).Value = Telítettség
+            Mh_név(x).Text = Drv.Name
+            T_teli(x) = Telítettség & " %" & vbCrLf & "Méret = " & Math.Round(Méret) & " GByte" & vbCrLf & "Szabad = " & Math.Round(Szabad) & " GByte" & vbCrLf
+        Next
+        For x = Nr(0) + 1 To 38
+            GMB(x).Visible = False
+            If x <= 12 Then
+                Teli(x).Visible = False
+                Mh_név(x).Text = ""
+            End If
+        Next
+        lblJelző.Visible = False
+        ' Ha meghajtó jött vagy ment (a PictureBox1_Click 0-ra állítja), az összesítő sáv is újraszámolódik.
+        If DCount <> OldDCount Then
+            Meghajtó()
+            OldDCount = DCount
+        End If
+    End Sub
+
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Nothing is updated while minimized, which spares the repeated drive queries.
         If WindowState = FormWindowState.Minimized Then Exit Sub
