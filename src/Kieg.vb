@@ -70,7 +70,7 @@ Public Class Kieg
                 Label1.Text = Jnev
                 RTB1.Clear()
                 Dim image As System.Drawing.Image
-                image = System.Drawing.Image.FromFile(App_path & "Ikon\Wordpad.png")
+                image = System.Drawing.Image.FromFile((App_path & "Ikon\Wordpad.png").Replace("\", IO.Path.DirectorySeparatorChar))
                 ExplorerBar1.Groups("2").Items.Add(Jnev, "2", image)
                 ' Writes the new empty note to disk right away, so it exists as a file and
                 ' survives the next Frissítés.
@@ -107,7 +107,7 @@ Public Class Kieg
         Dim i As Integer
         Dim image As System.Drawing.Image
         i = 0
-        image = System.Drawing.Image.FromFile(App_path & "Ikon\Wordpad.png")
+        image = System.Drawing.Image.FromFile((App_path & "Ikon\Wordpad.png").Replace("\", IO.Path.DirectorySeparatorChar))
         ' Every file in the folder becomes an item, whatever its extension, shown without the
         ' extension. GetFiles throws if the "Jegyzetek" folder does not exist.
         For Each fajl In Directory.GetFiles(App_path & "Jegyzetek\")

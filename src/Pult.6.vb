@@ -626,7 +626,7 @@ Megtelt:
 
 
                 pbÜnnep.Visible = True
-                pbÜnnep.Image = Image.FromFile(App_path & "\resources\" & Ünkép_helye(i))
+                pbÜnnep.Image = Image.FromFile((App_path & "\resources\" & Ünkép_helye(i)).Replace("\", IO.Path.DirectorySeparatorChar))
                 ToolTip1.ToolTipTitle = Ünnepelják(i)
                 ünTitle = Ünnepelják(i)
                 ToolTip1.SetToolTip(pbÜnnep, Ünnep_neve(i))
