@@ -122,16 +122,6 @@ Namespace Global.Softgroup.NetExplorerBar
                 _group.Changed()
             End Sub
 
-            Protected Overrides Sub SetItem(ByVal index As Integer, ByVal item As ExplorerBarItem)
-                item.Group = _group
-                MyBase.SetItem(index, item)
-                _group.Changed()
-            End Sub
-
-            Protected Overrides Sub RemoveItem(ByVal index As Integer)
-                MyBase.RemoveItem(index)
-                _group.Changed()
-            End Sub
 
             Protected Overrides Sub ClearItems()
                 MyBase.ClearItems()
@@ -253,16 +243,6 @@ Namespace Global.Softgroup.NetExplorerBar
                 _bar.Rebuild()
             End Sub
 
-            Protected Overrides Sub SetItem(ByVal index As Integer, ByVal item As ExplorerBarGroup)
-                item.Bar = _bar
-                MyBase.SetItem(index, item)
-                _bar.Rebuild()
-            End Sub
-
-            Protected Overrides Sub RemoveItem(ByVal index As Integer)
-                MyBase.RemoveItem(index)
-                _bar.Rebuild()
-            End Sub
 
             Protected Overrides Sub ClearItems()
                 MyBase.ClearItems()
