@@ -304,8 +304,8 @@ Hiba:
     Private Sub A_Gomb_Törlése_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A_Gomb_Törlése.Click
 
         ' Each later entry moves one place down over index Gomb, closing the gap before the count
-        ' drops by one.
-        For i As Integer = Gomb To Nr(Lap)
+        ' drops by one. Slot 38, the last, has no later entry to take.
+        For i As Integer = Gomb To Math.Min(Nr(Lap), 37)
             Cél(Lap, i) = Cél(Lap, i + 1)
             Név(Lap, i) = Név(Lap, i + 1)
         Next
