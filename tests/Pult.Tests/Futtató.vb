@@ -4,6 +4,14 @@
 Public Module Futtató
     Public Function Main(ByVal args() As String) As Integer
         Console.OutputEncoding = Text.Encoding.UTF8
+        If args.Length = 2 AndAlso args(0) = "--kilépés" Then
+            ' A kilépés próbája külön folyamatban fut, mert az End az egész folyamatot leállítja.
+            Global.Pult.My.MyProject.Forms.Pult.Show()
+            Application.DoEvents()
+            Lapnév(17) = "Kilépéskor mentve"
+            Hív(Global.Pult.My.MyProject.Forms.Pult, args(1), Nothing, EventArgs.Empty)
+            Return 3
+        End If
         Dim hibák As Integer = 0
         Dim kész As New Threading.ManualResetEvent(False)
         Using futtató = Xunit.Runners.AssemblyRunner.WithoutAppDomain(GetType(Futtató).Assembly.Location)

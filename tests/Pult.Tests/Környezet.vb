@@ -98,7 +98,7 @@ Public Module Környezet
     End Function
 
     ' A következő modális ablakot (MsgBox, InputBox, megerősítés) a kezelő kapja meg, amikor megjelenik.
-    Public Sub Válaszol(ByVal kezelő As Action(Of Form))
+    Public Function Válaszol(ByVal kezelő As Action(Of Form)) As Timer
         Dim időzítő As New Timer With {.Interval = 100}
         AddHandler időzítő.Tick, Sub()
                                      For Each f As Form In New ArrayList(Application.OpenForms)
@@ -110,7 +110,8 @@ Public Module Környezet
                                      Next
                                  End Sub
         időzítő.Start()
-    End Sub
+        Return időzítő
+    End Function
 
     ' Az InputBox szövegmezőjébe írja a választ és az OK-t nyomja meg.
     Public Sub BeírÉsOK(ByVal f As Form, ByVal szöveg As String)
@@ -130,4 +131,8 @@ Public Module Környezet
     Public Function Mező(ByVal o As Object, ByVal név As String) As Object
         Return o.GetType().GetField(név, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(o)
     End Function
+
+    Public Sub Mezőbe(ByVal o As Object, ByVal név As String, ByVal érték As Object)
+        o.GetType().GetField(név, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).SetValue(o, érték)
+    End Sub
 End Module
