@@ -59,6 +59,7 @@ Partial Class AboutBox1
         Me.TextBoxDescription.ReadOnly = True
         Me.TextBoxDescription.Size = New System.Drawing.Size(356, 70)
         Me.TextBoxDescription.TabIndex = 3
+        Me.TextBoxDescription.TabStop = False
         '
         'OKButton
         '
