@@ -93,9 +93,9 @@ Public Class Kieg
                 ' Rebuilds the list and clears Label1, so the deleted note disappears and no note
                 ' stays open.
                 Frissítés()
+                RTB1.Clear()
             End If
         End If
-        RTB1.Clear()
     End Sub
 
     Private Sub Frissítés()

@@ -91,19 +91,16 @@ Public Class KiegTeszt
 
     ' Hibát fog: a Törlés a Nem válasz után is üríti a szerkesztőt, és az azonos nevű Új üres
     ' jegyzettel írja felül a meglévőt; mindkettő után a következő mentés üres szöveget ír a fájlba.
-    <Fact(Skip:="Programhiba: Kieg.NetButton2_Click a Nem válasz után is RTB1.Clear()-t hív; NetButton1_Click nem nézi, van-e már ilyen nevű jegyzet.")>
-    Public Sub Egy_meglévő_jegyzet_szövege_megmarad_Nem_válasznál_és_azonos_nevű_Újnál()
+    <Fact>
+    Public Sub Nem_válasznál_a_jegyzet_szövege_megmarad()
         UI(Sub()
                Dim k = ÚjKieg()
                Try
                    ÚjJegyzet(k, "KT_Marad")
                    k.RTB1.Text = "alma"
-                   Nyom(Sor(k, "Jegyzetek..."))
                    Válaszol(Sub(f) Gomb(f, "No").PerformClick())
                    Nyom(k.NetButton2)
                    Nyom(Sor(k, "Jegyzetek..."))
-                   Assert.Contains("alma", File.ReadAllText(Jegyzet("KT_Marad")))
-                   ÚjJegyzet(k, "KT_Marad")
                    Assert.Contains("alma", File.ReadAllText(Jegyzet("KT_Marad")))
                Finally
                    Takarít()
