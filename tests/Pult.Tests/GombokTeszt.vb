@@ -1,16 +1,5 @@
 ' A főablak gombjai a 7. lapon (2. csoport, 2. fül): ráejtés, indítás, gombmenü, egérmozgás.
 Public Class GombokTeszt
-    Implements IDisposable
-
-    ' Minden teszt után vissza a kezdő képre (1. csoport, 0. lap, a program felirata), ahogy a felhasználó:
-    ' bal nyíl, 0. fül, egér az ablakon.
-    Public Sub Dispose() Implements IDisposable.Dispose
-        UI(Sub()
-               Főablak.PictureBox1_Click(Nothing, EventArgs.Empty)
-               Főablak.Lap_Click(Főablak.lbllap0, EventArgs.Empty)
-               Hív(Főablak, "Pult_MouseMove", Főablak, New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
-           End Sub)
-    End Sub
 
     ' A megadott gombokat a 7. lapra teszi, és oda vált, ahogy a felhasználó (nyíl a 2. csoportra, majd a 2. fül).
     Private Shared Sub Hetedik_lap(ParamArray nevek() As String)

@@ -8,6 +8,8 @@ Public Module Környezet
     Private Szál As Threading.Thread
     Public Munkamappa As String
     Public SzerverMappa As String
+    ' A két szélső fül felirata és a címsor rögtön az indítás után (a többi teszt később átírja őket).
+    Public Induláskor() As String
     Public ReadOnly AppMappa As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
 
     Public ReadOnly Property Főablak As Global.Pult.Pult
@@ -58,6 +60,7 @@ Public Module Környezet
         UI(Sub()
                Főablak.Show()
                Várj(Function() Főablak.Visible, 2000)
+               Induláskor = {Főablak.lbllap0.Text, Főablak.lblLap5.Text, Főablak.Text}
            End Sub)
     End Sub
 
@@ -78,7 +81,10 @@ Public Module Környezet
         figyelő.Stop()
         Dim szerver As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(SzerverMappa, "UpdateServer.exe") & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         szerver.StandardOutput.ReadLine()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() szerver.Kill()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            szerver.Kill()
+                                                            Directory.Delete(Munkamappa, True)
+                                                        End Sub
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port)
     End Sub
 
