@@ -1,22 +1,23 @@
 ' A Kiegészítők ablak (Kieg): számológép és jegyzetek. A jegyzetek az AppMappa\Jegyzetek mappában
 ' vannak; a tesztek KT_ kezdetű jegyzeteket készítenek, és a végén ezeket törlik.
 Public Class KiegTeszt
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        UI(AddressOf Takarít)
+    End Sub
 
     <Fact>
     Public Sub A_Kiegészítők_gomb_megnyitja_az_ablakot_a_jegyzetek_listájával()
         UI(Sub()
                Takarít()
                File.WriteAllText(Jegyzet("KT_Lista"), "")
-               Try
-                   Főablak.Mező = 0
-                   Főablak.Lap_Click(Főablak.lblLap2, EventArgs.Empty)
-                   Hív(Főablak, "Gomb_MouseDown", Főablak.Kép0, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
-                   Dim k = Global.Pult.My.MyProject.Forms.Kieg
-                   Assert.True(k.Visible)
-                   Assert.NotNull(Sor(k, "KT_Lista"))
-               Finally
-                   Takarít()
-               End Try
+               Főablak.Mező = 0
+               Főablak.Lap_Click(Főablak.lblLap2, EventArgs.Empty)
+               Hív(Főablak, "Gomb_MouseDown", Főablak.Kép0, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+               Dim k = Global.Pult.My.MyProject.Forms.Kieg
+               Assert.True(k.Visible)
+               Assert.NotNull(Sor(k, "KT_Lista"))
            End Sub)
     End Sub
 
@@ -24,21 +25,17 @@ Public Class KiegTeszt
     Public Sub A_számológép_összead_oszt_és_törli_a_kijelzőt()
         UI(Sub()
                Dim k = ÚjKieg()
-               Try
-                   Nyom(Sor(k, "Számológép"))
-                   Dim kijelző = k.NetCalculator1.Controls.Find("Kijelző", True)(0)
-                   Dim számol = Function(billentyűk As String) As String
-                                    For Each b In billentyűk
-                                        Gomb(k.NetCalculator1, b).PerformClick()
-                                    Next
-                                    Return kijelző.Text
-                                End Function
-                   Assert.Equal("42", számol("12+30="))
-                   Assert.Equal("3.5", számol("7÷2="))
-                   Assert.Equal("", számol("C"))
-               Finally
-                   Takarít()
-               End Try
+               Nyom(Sor(k, "Számológép"))
+               Dim kijelző = k.NetCalculator1.Controls.Find("Kijelző", True)(0)
+               Dim számol = Function(billentyűk As String) As String
+                                For Each b In billentyűk
+                                    Gomb(k.NetCalculator1, b).PerformClick()
+                                Next
+                                Return kijelző.Text
+                            End Function
+               Assert.Equal("42", számol("12+30="))
+               Assert.Equal("3.5", számol("7÷2="))
+               Assert.Equal("", számol("C"))
            End Sub)
     End Sub
 
@@ -46,27 +43,23 @@ Public Class KiegTeszt
     Public Sub Az_Új_jegyzet_fájlt_kap_más_elemre_kattintva_mentődik_és_visszatöltődik()
         UI(Sub()
                Dim k = ÚjKieg()
-               Try
-                   ' Mégse: nem lesz jegyzet.
-                   Válaszol(Sub(f) Gomb(f, "Cancel").PerformClick())
-                   Nyom(k.NetButton1)
-                   Assert.Equal("", k.Label1.Text)
-                   Assert.Empty(Directory.GetFiles(Path.Combine(AppMappa, "Jegyzetek"), "KT_*"))
-                   ÚjJegyzet(k, "KT_A")
-                   Assert.True(File.Exists(Jegyzet("KT_A")))
-                   k.RTB1.Text = "alma"
-                   Nyom(Sor(k, "Jegyzetek..."))
-                   Assert.Contains("alma", File.ReadAllText(Jegyzet("KT_A")))
-                   ÚjJegyzet(k, "KT_B")
-                   k.RTB1.Text = "korte"
-                   Nyom(Sor(k, "KT_A"))
-                   Assert.Contains("korte", File.ReadAllText(Jegyzet("KT_B")))
-                   Assert.Equal("KT_A", k.Label1.Text)
-                   ' A Mono RichTextBoxa mentéskor a végére \par-t ír, betöltéskor ebből sorvég lesz.
-                   Assert.Equal("alma", k.RTB1.Text.TrimEnd(ChrW(10)))
-               Finally
-                   Takarít()
-               End Try
+               ' Mégse: nem lesz jegyzet.
+               Válaszol(Sub(f) Gomb(f, "Cancel").PerformClick())
+               Nyom(k.NetButton1)
+               Assert.Equal("", k.Label1.Text)
+               Assert.Empty(Directory.GetFiles(Path.Combine(AppMappa, "Jegyzetek"), "KT_*"))
+               ÚjJegyzet(k, "KT_A")
+               Assert.True(File.Exists(Jegyzet("KT_A")))
+               k.RTB1.Text = "alma"
+               Nyom(Sor(k, "Jegyzetek..."))
+               Assert.Contains("alma", File.ReadAllText(Jegyzet("KT_A")))
+               ÚjJegyzet(k, "KT_B")
+               k.RTB1.Text = "korte"
+               Nyom(Sor(k, "KT_A"))
+               Assert.Contains("korte", File.ReadAllText(Jegyzet("KT_B")))
+               Assert.Equal("KT_A", k.Label1.Text)
+               ' A Mono RichTextBoxa mentéskor a végére \par-t ír, betöltéskor ebből sorvég lesz.
+               Assert.Equal("alma", k.RTB1.Text.TrimEnd(ChrW(10)))
            End Sub)
     End Sub
 
@@ -74,18 +67,14 @@ Public Class KiegTeszt
     Public Sub A_Törlés_megerősítés_után_törli_a_jegyzetet_értesít_és_üres_listánál_letiltódik()
         UI(Sub()
                Dim k = ÚjKieg()
-               Try
-                   ÚjJegyzet(k, "KT_Törlendő")
-                   Válaszol(Sub(f) Gomb(f, "Yes").PerformClick())
-                   Nyom(k.NetButton2)
-                   Assert.False(File.Exists(Jegyzet("KT_Törlendő")))
-                   Assert.Equal("Üzenet - Jegyzet", Felugró("A ""KT_TÖRLENDŐ"" - jegyzetet töröltük!").Text)
-                   Assert.Null(Sor(k, "KT_Törlendő"))
-                   Assert.Equal("", k.Label1.Text)
-                   Assert.False(k.NetButton2.Enabled)
-               Finally
-                   Takarít()
-               End Try
+               ÚjJegyzet(k, "KT_Törlendő")
+               Válaszol(Sub(f) Gomb(f, "Yes").PerformClick())
+               Nyom(k.NetButton2)
+               Assert.False(File.Exists(Jegyzet("KT_Törlendő")))
+               Assert.Equal("Üzenet - Jegyzet", Felugró("A ""KT_TÖRLENDŐ"" - jegyzetet töröltük!").Text)
+               Assert.Null(Sor(k, "KT_Törlendő"))
+               Assert.Equal("", k.Label1.Text)
+               Assert.False(k.NetButton2.Enabled)
            End Sub)
     End Sub
 
@@ -95,16 +84,12 @@ Public Class KiegTeszt
     Public Sub Nem_válasznál_a_jegyzet_szövege_megmarad()
         UI(Sub()
                Dim k = ÚjKieg()
-               Try
-                   ÚjJegyzet(k, "KT_Marad")
-                   k.RTB1.Text = "alma"
-                   Válaszol(Sub(f) Gomb(f, "No").PerformClick())
-                   Nyom(k.NetButton2)
-                   Nyom(Sor(k, "Jegyzetek..."))
-                   Assert.Contains("alma", File.ReadAllText(Jegyzet("KT_Marad")))
-               Finally
-                   Takarít()
-               End Try
+               ÚjJegyzet(k, "KT_Marad")
+               k.RTB1.Text = "alma"
+               Válaszol(Sub(f) Gomb(f, "No").PerformClick())
+               Nyom(k.NetButton2)
+               Nyom(Sor(k, "Jegyzetek..."))
+               Assert.Contains("alma", File.ReadAllText(Jegyzet("KT_Marad")))
            End Sub)
     End Sub
 
@@ -112,16 +97,12 @@ Public Class KiegTeszt
     Public Sub Név_nélküli_jegyzetbe_írva_figyelmeztet_megnyitott_jegyzetnél_nem()
         UI(Sub()
                Dim k = ÚjKieg()
-               Try
-                   k.RTB1.AppendText("x")
-                   Assert.NotNull(Felugró("Nem adtál nevet a jegyzetnek!"))
-                   k = ÚjKieg()
-                   ÚjJegyzet(k, "KT_Nevű")
-                   k.RTB1.AppendText("x")
-                   Assert.Null(Felugró("Nem adtál nevet"))
-               Finally
-                   Takarít()
-               End Try
+               k.RTB1.AppendText("x")
+               Assert.NotNull(Felugró("Nem adtál nevet a jegyzetnek!"))
+               k = ÚjKieg()
+               ÚjJegyzet(k, "KT_Nevű")
+               k.RTB1.AppendText("x")
+               Assert.Null(Felugró("Nem adtál nevet"))
            End Sub)
     End Sub
 
@@ -129,23 +110,19 @@ Public Class KiegTeszt
     Public Sub A_Font_a_kijelölés_betűjét_állítja_vegyes_kijelölésnél_is()
         UI(Sub()
                Dim k = ÚjKieg()
-               Try
-                   ÚjJegyzet(k, "KT_Betű")
-                   k.RTB1.Text = "alma korte"
-                   k.RTB1.Select(0, 4)
-                   Válaszol(Sub(f) BetűOK(f, "20", "Bold"))
-                   Nyom(k.NetButton3)
-                   Assert.Equal(New Single() {20, 1}, {k.RTB1.SelectionFont.Size, k.RTB1.SelectionFont.Style})
-                   k.RTB1.Select(5, 5)
-                   Assert.Equal(FontStyle.Regular, k.RTB1.SelectionFont.Style)
-                   ' Vegyes kijelölésnél a SelectionFont Nothing: a Catch ág kérdez.
-                   k.RTB1.Select(2, 5)
-                   Válaszol(Sub(f) BetűOK(f, "12", "Italic"))
-                   Nyom(k.NetButton3)
-                   Assert.Equal(New Single() {12, 2}, {k.RTB1.SelectionFont.Size, k.RTB1.SelectionFont.Style})
-               Finally
-                   Takarít()
-               End Try
+               ÚjJegyzet(k, "KT_Betű")
+               k.RTB1.Text = "alma korte"
+               k.RTB1.Select(0, 4)
+               Válaszol(Sub(f) BetűOK(f, "20", "Bold"))
+               Nyom(k.NetButton3)
+               Assert.Equal(New Single() {20, 1}, {k.RTB1.SelectionFont.Size, k.RTB1.SelectionFont.Style})
+               k.RTB1.Select(5, 5)
+               Assert.Equal(FontStyle.Regular, k.RTB1.SelectionFont.Style)
+               ' Vegyes kijelölésnél a SelectionFont Nothing: a Catch ág kérdez.
+               k.RTB1.Select(2, 5)
+               Válaszol(Sub(f) BetűOK(f, "12", "Italic"))
+               Nyom(k.NetButton3)
+               Assert.Equal(New Single() {12, 2}, {k.RTB1.SelectionFont.Size, k.RTB1.SelectionFont.Style})
            End Sub)
     End Sub
 
@@ -153,28 +130,24 @@ Public Class KiegTeszt
     Public Sub A_vágólap_és_visszavonás_gombjai_és_menüpontjai_a_jegyzet_szövegén_dolgoznak()
         UI(Sub()
                Dim k = ÚjKieg()
-               Try
-                   ÚjJegyzet(k, "KT_Vágólap")
-                   ' Másolás, Kivágás, Beillesztés, Vissza, Újra: előbb a gombok, aztán a helyi menü.
-                   For Each g In {New Action() {Sub() Nyom(k.NetButton8), Sub() Nyom(k.NetButton7), Sub() Nyom(k.NetButton6), Sub() Nyom(k.NetButton4), Sub() Nyom(k.NetButton5)},
-                                  New Action() {AddressOf k.mnuMásolás.PerformClick, AddressOf k.mnuKivágás.PerformClick, AddressOf k.mnuBeillesztés.PerformClick, AddressOf k.mnuUndo.PerformClick, AddressOf k.mnuDo.PerformClick}}
-                       Clipboard.Clear()
-                       k.RTB1.Text = "alma korte"
-                       k.RTB1.Select(0, 4) : g(0)()
-                       Assert.Equal("alma", Clipboard.GetText())
-                       k.RTB1.Select(4, 6) : g(1)()
-                       Assert.Equal("alma", k.RTB1.Text)
-                       g(3)()
-                       Assert.Equal("alma korte", k.RTB1.Text)
-                       g(4)()
-                       Assert.Equal("alma", k.RTB1.Text)
-                       k.RTB1.Select(4, 0) : g(2)()
-                       ' A Mono RichTextBoxa RTF-beillesztéskor bekezdésvéget tesz a szöveg végére.
-                       Assert.Equal("alma korte", k.RTB1.Text.TrimEnd(ChrW(10)))
-                   Next
-               Finally
-                   Takarít()
-               End Try
+               ÚjJegyzet(k, "KT_Vágólap")
+               ' Másolás, Kivágás, Beillesztés, Vissza, Újra: előbb a gombok, aztán a helyi menü.
+               For Each g In {New Action() {Sub() Nyom(k.NetButton8), Sub() Nyom(k.NetButton7), Sub() Nyom(k.NetButton6), Sub() Nyom(k.NetButton4), Sub() Nyom(k.NetButton5)},
+                              New Action() {AddressOf k.mnuMásolás.PerformClick, AddressOf k.mnuKivágás.PerformClick, AddressOf k.mnuBeillesztés.PerformClick, AddressOf k.mnuUndo.PerformClick, AddressOf k.mnuDo.PerformClick}}
+                   Clipboard.Clear()
+                   k.RTB1.Text = "alma korte"
+                   k.RTB1.Select(0, 4) : g(0)()
+                   Assert.Equal("alma", Clipboard.GetText())
+                   k.RTB1.Select(4, 6) : g(1)()
+                   Assert.Equal("alma", k.RTB1.Text)
+                   g(3)()
+                   Assert.Equal("alma korte", k.RTB1.Text)
+                   g(4)()
+                   Assert.Equal("alma", k.RTB1.Text)
+                   k.RTB1.Select(4, 0) : g(2)()
+                   ' A Mono RichTextBoxa RTF-beillesztéskor bekezdésvéget tesz a szöveg végére.
+                   Assert.Equal("alma korte", k.RTB1.Text.TrimEnd(ChrW(10)))
+               Next
            End Sub)
     End Sub
 
@@ -206,7 +179,7 @@ Public Class KiegTeszt
 
     ' A vezérlő kattintása (a védett OnClick), ahogy az egér váltja ki.
     Private Shared Sub Nyom(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        Hív(c, "OnClick", EventArgs.Empty)
     End Sub
 
     ' Az explorer bar fejléc- vagy elemsora a szövege szerint.
