@@ -210,7 +210,7 @@ Partial Public Class Pult
                 Üzenet(1) = son
                 Üzenet(2) = My.Computer.FileSystem.ReadAllText(b)
                 frmEml.Show()
-                My.Computer.FileSystem.DeleteFile(b, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(b)
                 ' Only one file matching today is shown and deleted per call. Any others wait for
                 ' later ticks, and the missed-reminder notice below is skipped while a match
                 ' exists.
