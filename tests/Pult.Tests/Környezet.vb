@@ -58,6 +58,8 @@ Public Module Környezet
         Next
         SzerverIndítás()
         UI(Sub()
+               ' A belépő szerelvény itt a futtató; a valódi indításkor a Pult.exe, annak adatait adja a My.Application.Info.
+               GetType(Microsoft.VisualBasic.ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(Global.Pult.My.MyProject.Application, New Microsoft.VisualBasic.ApplicationServices.AssemblyInfo(GetType(Global.Pult.Pult).Assembly))
                Főablak.Show()
                Várj(Function() Főablak.Visible, 2000)
                Induláskor = {Főablak.lbllap0.Text, Főablak.lblLap5.Text, Főablak.Text}

@@ -152,8 +152,6 @@ Public Class ŰrlapokTeszt
         UI(Sub()
                Dim szerelvény = GetType(Global.Pult.Pult).Assembly
                Dim cím = CType(Attribute.GetCustomAttribute(szerelvény, GetType(Reflection.AssemblyTitleAttribute)), Reflection.AssemblyTitleAttribute).Title
-               ' A futtató a belépő szerelvény; a valódi indításkor a Pult.exe az, annak adatait kapja a My.Application.Info.
-               GetType(Microsoft.VisualBasic.ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(Global.Pult.My.MyProject.Application, New Microsoft.VisualBasic.ApplicationServices.AssemblyInfo(szerelvény))
                Hív(Főablak, "Home_Click", Főablak.Home, EventArgs.Empty)
                Dim a = Global.Pult.My.MyProject.Forms.AboutBox1
                Try
