@@ -23,9 +23,9 @@ Partial Public Class Pult
 
 
         Randomize()
-        ' Rnd returns a value in [0, 1), so i always falls in 1..V_max. For example, with V_max =
-        ' 10 and Rnd = 0.95, Int(10.5) gives 10.
-        Dim i As Integer = Int(V_max * Rnd() + 1)
+        ' Rnd returns a value in [0, 1), so i falls in 0..V_max, the entries Vicc_olvas fills. For
+        ' example, with V_max = 10 and Rnd = 0.95, Int(10.45) gives 10.
+        Dim i As Integer = Int((V_max + 1) * Rnd())
         ToolTip1.ToolTipTitle = CStr(i) & ". vicc."
         ToolTip1.SetToolTip(pb_Vicc, Vicc(i))
 

@@ -45,12 +45,17 @@ Public Class NaptárTeszt
                Dim szöveg = File.ReadAllText(Path.Combine(AppMappa, "v.txt"))
                ' A fájl "<>" sorral kezdődik, így a darabok közül az (n+1). az n. bejegyzés.
                Dim darabok = szöveg.Split({"<>" & vbCrLf}, StringSplitOptions.None)
-               Hív(Főablak, "pb_Vicc_MouseEnter", Főablak.pb_Vicc, EventArgs.Empty)
-               Dim cím = Főablak.ToolTip1.ToolTipTitle
-               Assert.Matches("^\d+\. vicc\.$", cím)
-               Dim n = CInt(cím.Split("."c)(0))
-               Assert.InRange(n, 0, darabok.Length - 2)
-               Assert.Equal(vbCrLf & darabok(n + 1), Főablak.ToolTip1.GetToolTip(Főablak.pb_Vicc))
+               ' Sok rámutatás után a fájl minden bejegyzése (az elsőt is beleértve) előkerül.
+               Dim látott As New HashSet(Of Integer)
+               For próba = 1 To 200
+                   Hív(Főablak, "pb_Vicc_MouseEnter", Főablak.pb_Vicc, EventArgs.Empty)
+                   Dim cím = Főablak.ToolTip1.ToolTipTitle
+                   Assert.Matches("^\d+\. vicc\.$", cím)
+                   Dim n = CInt(cím.Split("."c)(0))
+                   Assert.Equal(vbCrLf & darabok(n + 1), Főablak.ToolTip1.GetToolTip(Főablak.pb_Vicc))
+                   látott.Add(n)
+               Next
+               Assert.Equal(Enumerable.Range(0, darabok.Length - 1), látott.OrderBy(Function(n) n))
                Hív(Főablak, "pb_Vicc_Click", Főablak.pb_Vicc, EventArgs.Empty)
                Dim ablak = Global.Pult.My.MyProject.Forms.Viccek
                Try
