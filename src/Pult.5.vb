@@ -211,10 +211,10 @@ Partial Public Class Pult
 
 
             If Nr(Lap) = 39 Then
-                MsgBox("Az oldalra maximum 39 - gombot lehet ráhúzni!", vbExclamation, "Tele az oldal!")
-                ' Resets the counter to the last slot. Files placed earlier in the same drop stay
-                ' on the page.
+                ' Resets the counter to the last slot before the warning, whose wait lets Timer1
+                ' redraw the page. Files placed earlier in the same drop stay on the page.
                 Nr(Lap) = 38
+                MsgBox("Az oldalra maximum 39 - gombot lehet ráhúzni!", vbExclamation, "Tele az oldal!")
                 Exit Sub
             End If
             ' Option Compare Text makes this match ".LNK" in any case.

@@ -41,6 +41,8 @@ Public Class GombokTeszt
                Dim cím As String = ""
                Válaszol(Sub(f)
                             cím = f.Text
+                            ' A figyelmeztetés alatt a Timer1 is üt (másodpercenként újrarajzolja a lapot).
+                            Várj(Function() False, 1200)
                             Gomb(f, "OK").PerformClick()
                         End Sub)
                Ejt(a, b, Path.Combine(Munkamappa, "harmadik.txt"))
