@@ -4,12 +4,18 @@
 Public Module Futtató
     Public Function Main(ByVal args() As String) As Integer
         Console.OutputEncoding = Text.Encoding.UTF8
-        If args.Length = 2 AndAlso args(0) = "--kilépés" Then
-            ' A kilépés próbája külön folyamatban fut, mert az End az egész folyamatot leállítja.
-            Global.Pult.My.MyProject.Forms.Pult.Show()
+        If args.Length > 0 AndAlso args(0).StartsWith("--") Then
+            ' Külön folyamatban futó próbák: a kilépésé (az End az egész folyamatot leállítja) és az
+            ' ünnepeké (faketime alatt, más dátummal indítva).
+            Dim f = Global.Pult.My.MyProject.Forms.Pult
+            f.Show()
             Application.DoEvents()
+            If args(0) = "--ünnep" Then
+                Console.WriteLine(f.pbÜnnep.Visible & "|" & (f.pbÜnnep.Image IsNot Nothing) & "|" & Mező(f, "ünTitle"))
+                Return 0
+            End If
             Lapnév(17) = "Kilépéskor mentve"
-            Hív(Global.Pult.My.MyProject.Forms.Pult, args(1), Nothing, EventArgs.Empty)
+            Hív(f, args(1), Nothing, EventArgs.Empty)
             Return 3
         End If
         Dim hibák As Integer = 0

@@ -140,6 +140,17 @@ Public Module Környezet
         Return o.GetType().GetField(név, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(o)
     End Function
 
+    ' A programot külön folyamatban indítja (a tesztfuttató egy --próba módjában) a szállított adatok
+    ' másolatával a megadott mappában, kérésre más dátummal (faketime); megvárja a végét.
+    Public Function KülönFolyamat(ByVal mappa As String, ByVal próba As String, Optional ByVal dátum As String = Nothing) As Process
+        Directory.CreateDirectory(mappa)
+        File.Copy(Path.Combine(AppMappa, "Data.ini"), Path.Combine(mappa, "Data.ini"), True)
+        File.Copy(Path.Combine(AppMappa, "v.txt"), Path.Combine(mappa, "v.txt"), True)
+        Dim p As Process = Process.Start(New ProcessStartInfo("env", If(dátum Is Nothing, "", "faketime " & dátum & " ") & "mono """ & Path.Combine(AppMappa, "Pult.Tests.exe") & """ " & próba) With {.UseShellExecute = False, .WorkingDirectory = mappa, .RedirectStandardOutput = True})
+        p.WaitForExit(60000)
+        Return p
+    End Function
+
     Public Sub Mezőbe(ByVal o As Object, ByVal név As String, ByVal érték As Object)
         o.GetType().GetField(név, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).SetValue(o, érték)
     End Sub

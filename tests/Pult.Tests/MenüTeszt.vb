@@ -34,11 +34,7 @@ Public Class MenüTeszt
         UI(Sub()
                For Each kezelő In {"mnuKilépés_Click", "ToolStripMenuItem2_Click"}
                    Dim mappa As String = Path.Combine(Munkamappa, kezelő)
-                   Directory.CreateDirectory(mappa)
-                   File.Copy(Path.Combine(AppMappa, "Data.ini"), Path.Combine(mappa, "Data.ini"), True)
-                   File.Copy(Path.Combine(AppMappa, "v.txt"), Path.Combine(mappa, "v.txt"), True)
-                   Dim p As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppMappa, "Pult.Tests.exe") & """ --kilépés " & kezelő) With {.UseShellExecute = False, .WorkingDirectory = mappa})
-                   Assert.True(p.WaitForExit(60000))
+                   Dim p As Process = KülönFolyamat(mappa, "--kilépés " & kezelő)
                    Assert.Equal(0, p.ExitCode)
                    Assert.Equal("Kilépéskor mentve", File.ReadAllLines(Path.Combine(mappa, "Data.ini"))(17))
                Next

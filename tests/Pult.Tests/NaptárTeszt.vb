@@ -45,6 +45,9 @@ Public Class NaptárTeszt
                Dim szöveg = File.ReadAllText(Path.Combine(AppMappa, "v.txt"))
                ' A fájl "<>" sorral kezdődik, így a darabok közül az (n+1). az n. bejegyzés.
                Dim darabok = szöveg.Split({"<>" & vbCrLf}, StringSplitOptions.None)
+               ' A viccek úgy, ahogy indításkor beolvasódnak (a Form1_Load-ot újrafuttató tesztek kétszer olvasnák be).
+               ReDim Vicc(2000)
+               Vicc_olvas()
                ' Sok rámutatás után a fájl minden bejegyzése (az elsőt is beleértve) előkerül.
                Dim látott As New HashSet(Of Integer)
                For próba = 1 To 200
@@ -76,23 +79,14 @@ Public Class NaptárTeszt
     End Function
 
     <Fact>
-    Public Sub Ünnepnapon_az_ünnep_képe_és_súgója_látszik_más_napon_a_kép_rejtve()
+    Public Sub Ünnepnapon_az_ünnep_képe_és_neve_látszik_más_napon_a_kép_rejtve()
         UI(Sub()
-               Dim év = Today.Year
-               Dim hv As Date = Húsvét(év)
-               Dim ünnepek As New List(Of Date) From {hv, hv.AddDays(1), hv.AddDays(49), hv.AddDays(50), hv.AddDays(-2),
-                   Vasárnap(New Date(év, 5, 1), 1), Vasárnap(New Date(év, 5, 31), -1), Vasárnap(New Date(év, 3, 31), -1), Vasárnap(New Date(év, 10, 31), -1)}
-               For Each hn In {"1.1", "3.15", "5.1", "8.20", "10.6", "10.23", "11.1", "12.6", "12.24", "12.25", "12.26", "2.14", "3.8"}
-                   ünnepek.Add(New Date(év, CInt(hn.Split("."c)(0)), CInt(hn.Split("."c)(1))))
+               ' A program más dátummal indul (faketime): szenteste, pünkösdvasárnap (húsvét + 49 nap) és egy hétköznap.
+               For Each eset In {"2026-12-24|True|True|Szent este", "2026-05-24|True|True|Pünkösd vasárnap", "2026-12-15|False|False|"}
+                   Dim nap As String = eset.Split("|"c)(0)
+                   Dim p As Process = KülönFolyamat(Path.Combine(Munkamappa, nap), "--ünnep", nap)
+                   Assert.Equal(Mid(eset, 12), p.StandardOutput.ReadToEnd().Trim())
                Next
-               Főablak.pbÜnnep.Visible = Not ünnepek.Contains(Today)
-               Hív(Főablak, "Timer2_Tick", Nothing, EventArgs.Empty)
-               ' Ma csak az egyik ág futhat: az Ünnepek a rendszerdátumot használja.
-               Assert.Equal(ünnepek.Contains(Today), Főablak.pbÜnnep.Visible)
-               If ünnepek.Contains(Today) Then
-                   Assert.NotNull(Főablak.pbÜnnep.Image)
-                   Assert.NotEmpty(Főablak.ToolTip1.GetToolTip(Főablak.pbÜnnep))
-               End If
            End Sub)
     End Sub
 
