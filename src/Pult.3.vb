@@ -287,7 +287,7 @@ Partial Public Class Pult
     Private Sub Drv_counter()
         Dim x As Integer
         Dim Drv As IO.DriveInfo
-        Dim Ikon, Típus As String
+        Dim Ikon, Típus, Adatok As String
         Dim Méret, Szabad, Telítettség As Double
         ' A 0. lap meghajtónként egy gombot, egy sávot (Teli) és egy címkét (Mh_név) mutat, legfeljebb 13-at.
         Nr(0) = Math.Min(DCount, 13) - 1
@@ -318,14 +318,14 @@ Partial Public Class Pult
                 Méret = Drv.TotalSize / 1024 / 1024 / 1024
                 Szabad = Drv.AvailableFreeSpace / 1024 / 1024 / 1024
                 If Méret > 0 Then Telítettség = Math.Round(100 - (Szabad / (Méret / 100)), 2)
-                Típus = Típus & vbCrLf & "Méret = " & Math.Round(Méret) & " GByte" & vbCrLf & "Szabad = " & Math.Round(Szabad) & " GByte"
             End If
+            Adatok = "Méret = " & Math.Round(Méret) & " GByte" & vbCrLf & "Szabad = " & Math.Round(Szabad) & " GByte"
             T_title(x) = Név(0, x)
-            T_tip(x) = Típus
+            T_tip(x) = Típus & If(Drv.IsReady, vbCrLf & Adatok, "")
             Teli(x).Visible = True
             Teli(x).Value = Telítettség
             Mh_név(x).Text = Drv.Name
-            T_teli(x) = Telítettség & " %" & vbCrLf & "Méret = " & Math.Round(Méret) & " GByte" & vbCrLf & "Szabad = " & Math.Round(Szabad) & " GByte" & vbCrLf
+            T_teli(x) = Telítettség & " %" & vbCrLf & Adatok & vbCrLf
         Next
         For x = Nr(0) + 1 To 38
             GMB(x).Visible = False
