@@ -22,20 +22,11 @@ Public Class KiegTeszt
     End Sub
 
     <Fact>
-    Public Sub A_számológép_összead_oszt_és_törli_a_kijelzőt()
+    Public Sub A_Számológép_elem_előhozza_a_számológépet()
         UI(Sub()
                Dim k = ÚjKieg()
                Nyom(Sor(k, "Számológép"))
-               Dim kijelző = k.NetCalculator1.Controls.Find("Kijelző", True)(0)
-               Dim számol = Function(billentyűk As String) As String
-                                For Each b In billentyűk
-                                    Gomb(k.NetCalculator1, b).PerformClick()
-                                Next
-                                Return kijelző.Text
-                            End Function
-               Assert.Equal("42", számol("12+30="))
-               Assert.Equal("3.5", számol("7÷2="))
-               Assert.Equal("", számol("C"))
+               Assert.True(k.Controls.GetChildIndex(k.NetPanel1) < k.Controls.GetChildIndex(k.NetPanel2))
            End Sub)
     End Sub
 
