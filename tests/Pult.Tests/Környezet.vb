@@ -151,6 +151,23 @@ Public Module Környezet
         Return p
     End Function
 
+    ' A registry (Mono alatt a gépen maradó tárolója) egy értékének mostani állapota; a visszaadott művelet
+    ' ezt állítja vissza: a régi értéket visszaírja vagy az újat törli, a közben készült kulcsokat törli.
+    Public Function RegistryÁllapot(ByVal gyökér As Microsoft.Win32.RegistryKey, ByVal kulcs As String, ByVal név As String) As Action
+        Dim részek() As String = kulcs.Split("\"c)
+        Dim új As String = Enumerable.Range(1, részek.Length).Select(Function(n) String.Join("\", részek.Take(n))).FirstOrDefault(Function(k) gyökér.OpenSubKey(k) Is Nothing)
+        Dim előtte As Object = If(új Is Nothing, gyökér.OpenSubKey(kulcs).GetValue(név), Nothing)
+        Return Sub()
+                   If új IsNot Nothing Then
+                       If gyökér.OpenSubKey(új) IsNot Nothing Then gyökér.DeleteSubKeyTree(új)
+                   ElseIf előtte Is Nothing Then
+                       gyökér.OpenSubKey(kulcs, True).DeleteValue(név, False)
+                   Else
+                       gyökér.OpenSubKey(kulcs, True).SetValue(név, előtte)
+                   End If
+               End Sub
+    End Function
+
     Public Sub Mezőbe(ByVal o As Object, ByVal név As String, ByVal érték As Object)
         o.GetType().GetField(név, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).SetValue(o, érték)
     End Sub

@@ -1,33 +1,46 @@
 ' Az Office lap (1. lap): keresés a Program Files alatt (Mono alatt /opt), újrakeresés, alapértelmezett böngésző.
 Public Class OfficeTeszt
+    Implements IDisposable
 
-    ' Egy kitalált Office12 mappa a keresett programok közül kettővel.
-    Private Shared Function OfficeMappa() As String
+    ' Amit a teszt maga hozott létre (a legutóbbi elöl); a gépen már meglévőhöz nem nyúl.
+    Private ReadOnly Készült As New List(Of String)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each p In Készült
+            If File.Exists(p) Then File.Delete(p) Else Directory.Delete(p)
+        Next
+    End Sub
+
+    ' Egy Office12 mappa a keresett programok közül kettővel; csak a hiányzó részét készíti el.
+    Private Function OfficeMappa() As String
         Dim mappa As String = Path.Combine(Microsoft.VisualBasic.FileIO.SpecialDirectories.ProgramFiles, "Microsoft Office", "Office12")
-        Directory.CreateDirectory(mappa)
-        File.WriteAllText(Path.Combine(mappa, "Winword.exe"), "")
-        File.WriteAllText(Path.Combine(mappa, "Excel.exe"), "")
+        For Each m In {Path.GetDirectoryName(mappa), mappa}
+            If Not Directory.Exists(m) Then Directory.CreateDirectory(m) : Készült.Insert(0, m)
+        Next
+        For Each f In {Path.Combine(mappa, "Winword.exe"), Path.Combine(mappa, "Excel.exe")}
+            If Not File.Exists(f) Then File.WriteAllText(f, "") : Készült.Insert(0, f)
+        Next
         Return mappa
+    End Function
+
+    ' Az 1. lap gombjainak nevei sorban.
+    Private Shared Function Nevek() As String()
+        Return Enumerable.Range(0, Nr(1) + 1).Select(Function(i) Név(1, i)).ToArray()
     End Function
 
     <Fact>
     Public Sub Első_futáskor_a_keresés_kitölti_az_Office_lapot_és_törli_a_jelzőt()
         UI(Sub()
-               Dim mappa As String = OfficeMappa()
-               Try
-                   Mezőbe(Főablak, "elsőfutás", True)
-                   Főablak.Mentés()
-                   Főablak.Form1_Load(Főablak, EventArgs.Empty)
-                   Assert.Equal(1, Nr(1))
-                   Assert.Equal("Microsoft Word", Név(1, 0))
-                   Assert.Equal("Microsoft Excel", Név(1, 1))
-                   Assert.Equal("Office -2007", Lapnév(1))
-                   Assert.False(Mező(Főablak, "elsőfutás"))
-                   Dim ini() As String = File.ReadAllLines("Data.ini")
-                   Assert.Equal("False", ini(ini.Length - 10))
-               Finally
-                   Directory.Delete(Path.GetDirectoryName(mappa), True)
-               End Try
+               OfficeMappa()
+               Mezőbe(Főablak, "elsőfutás", True)
+               Főablak.Mentés()
+               Főablak.Form1_Load(Főablak, EventArgs.Empty)
+               ' A gépen már meglévő (pl. Visio) találatok a két program után jönnek.
+               Assert.Equal({"Microsoft Word", "Microsoft Excel"}, Nevek().Take(2))
+               Assert.Equal("Office -2007", Lapnév(1))
+               Assert.False(Mező(Főablak, "elsőfutás"))
+               Dim ini() As String = File.ReadAllLines("Data.ini")
+               Assert.Equal("False", ini(ini.Length - 10))
            End Sub)
     End Sub
 
@@ -35,34 +48,37 @@ Public Class OfficeTeszt
     Public Sub Újrakereséskor_a_ráhúzott_gombok_maradnak_a_régi_találatok_nem_duplázódnak()
         UI(Sub()
                Dim mappa As String = OfficeMappa()
-               Try
-                   Nr(1) = 2
-                   Cél(1, 0) = mappa & "\Winword.exe" : Név(1, 0) = "Microsoft Word"
-                   Cél(1, 1) = "/tmp/sajat.sh" : Név(1, 1) = "sajat"
-                   Cél(1, 2) = "/régi/Outlook.exe" : Név(1, 2) = "Microsoft Outlook"
-                   Válaszol(Sub(f) Gomb(f, "OK").PerformClick())
-                   Hív(Főablak, "mnuOffice_Click", Nothing, EventArgs.Empty)
-                   Assert.Equal(2, Nr(1))
-                   Assert.Equal({"Microsoft Word", "Microsoft Excel", "sajat"}, {Név(1, 0), Név(1, 1), Név(1, 2)})
-                   Assert.Equal("/tmp/sajat.sh", Cél(1, 2))
-               Finally
-                   Directory.Delete(Path.GetDirectoryName(mappa), True)
-               End Try
+               ' A keresés találatai ezen a gépen (a két programon kívül a már meglévők is).
+               Főablak.Office()
+               Dim talált() As String = Nevek()
+               Nr(1) = 2
+               Cél(1, 0) = mappa & "\Winword.exe" : Név(1, 0) = "Microsoft Word"
+               Cél(1, 1) = "/tmp/sajat.sh" : Név(1, 1) = "sajat"
+               Cél(1, 2) = "/régi/Outlook.exe" : Név(1, 2) = "Microsoft Outlook"
+               Válaszol(Sub(f) Gomb(f, "OK").PerformClick())
+               Hív(Főablak, "mnuOffice_Click", Nothing, EventArgs.Empty)
+               Assert.Equal(talált.Concat({"sajat"}), Nevek())
+               Assert.Equal("/tmp/sajat.sh", Cél(1, Nr(1)))
            End Sub)
     End Sub
 
     <Fact>
     Public Sub Az_Office_lapon_a_címke_a_böngészőt_nevezi_meg_és_a_jelző_a_gombja_alá_kerül()
         UI(Sub()
-               Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("HTTP\shell\open\command").SetValue("", """C:\Program Files\Mozilla Firefox\firefox.exe"" -osint -url ""%1""")
-               Nr(1) = 1
-               Cél(1, 0) = "/tmp/a.sh" : Név(1, 0) = "Jegyzet"
-               Cél(1, 1) = "/tmp/firefox.sh" : Név(1, 1) = "Firefox"
-               Lap = 1
-               Főablak.Megjelenítés()
-               Assert.Equal("Az alapértelmezett Web böngésző: Firefox", Főablak.lblBrowser.Text)
-               Assert.True(Főablak.lblJelző.Visible)
-               Assert.Equal(New Point(Főablak.Kép1.Left, Főablak.Kép1.Top + 40), Főablak.lblJelző.Location)
+               Dim visszaállít As Action = RegistryÁllapot(Microsoft.Win32.Registry.ClassesRoot, "HTTP\shell\open\command", "")
+               Try
+                   Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("HTTP\shell\open\command").SetValue("", """C:\Program Files\Mozilla Firefox\firefox.exe"" -osint -url ""%1""")
+                   Nr(1) = 1
+                   Cél(1, 0) = "/tmp/a.sh" : Név(1, 0) = "Jegyzet"
+                   Cél(1, 1) = "/tmp/firefox.sh" : Név(1, 1) = "Firefox"
+                   Lap = 1
+                   Főablak.Megjelenítés()
+                   Assert.Equal("Az alapértelmezett Web böngésző: Firefox", Főablak.lblBrowser.Text)
+                   Assert.True(Főablak.lblJelző.Visible)
+                   Assert.Equal(New Point(Főablak.Kép1.Left, Főablak.Kép1.Top + 40), Főablak.lblJelző.Location)
+               Finally
+                   visszaállít()
+               End Try
            End Sub)
     End Sub
 

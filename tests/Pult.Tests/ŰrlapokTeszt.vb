@@ -1,5 +1,7 @@
 ' A Beállítások, a Névjegy, a mai események és az emlékeztető ablaka.
 Public Class ŰrlapokTeszt
+    ' Az OK a Run kulcsba ír vagy onnan töröl: a tesztek a végén visszaállítják, ami előtte ott volt.
+    Private Const Run As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
 
     ' A színválasztó (a program ColorDialog-ja) megnyílásakor a megadott színt választja OK-val.
     Private Shared Sub SzíntVálaszt(ByVal párbeszéd As ColorDialog, ByVal szín As Color)
@@ -21,6 +23,7 @@ Public Class ŰrlapokTeszt
     Public Sub A_beállítások_OK_után_érvényesek_a_Data_iniba_kerülnek_és_Init_után_is_megmaradnak()
         UI(Sub()
                Dim régi = {R0, G0, B0, Bubor, Gr, col1, col2, angle}
+               Dim visszaállít As Action = RegistryÁllapot(Microsoft.Win32.Registry.CurrentUser, Run, "Pult")
                Dim s As Global.Pult.Setup = Nothing
                Try
                    Gr = False
@@ -60,6 +63,7 @@ Public Class ŰrlapokTeszt
                    col1 = régi(5) : col2 = régi(6) : angle = régi(7)
                    Főablak.Mentés()
                    Főablak.Init()
+                   visszaállít()
                End Try
            End Sub)
     End Sub
@@ -68,7 +72,8 @@ Public Class ŰrlapokTeszt
     Public Sub Indítás_Windowszal_beírja_és_törli_a_Run_értéket_a_Mégse_semmit_sem_változtat()
         UI(Sub()
                Const kulcs As String = "HKEY_CURRENT_USER\SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
-               Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run").Close()
+               Dim visszaállít As Action = RegistryÁllapot(Microsoft.Win32.Registry.CurrentUser, Run, "Pult")
+               Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Run).Close()
                Dim s As Global.Pult.Setup = Nothing
                Try
                    For Each be In {True, False}
@@ -94,6 +99,7 @@ Public Class ŰrlapokTeszt
                    Assert.Equal(háttér, Color.FromArgb(R0, G0, B0).ToArgb)
                Finally
                    If s IsNot Nothing AndAlso Not s.IsDisposed Then s.Close()
+                   visszaállít()
                End Try
            End Sub)
     End Sub
