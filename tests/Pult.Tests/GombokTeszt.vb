@@ -22,7 +22,7 @@ Public Class GombokTeszt
     End Sub
 
     Private Shared Function Nevek() As String
-        Return String.Join(" ", Enumerable.Range(0, Nr(7) + 1).Select(Function(i) Név(7, i)))
+        Return String.Join(" ", Gombnevek(7))
     End Function
 
     <Fact>

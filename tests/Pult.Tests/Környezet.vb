@@ -159,13 +159,18 @@ Public Module Környezet
         Dim előtte As Object = If(új Is Nothing, gyökér.OpenSubKey(kulcs).GetValue(név), Nothing)
         Return Sub()
                    If új IsNot Nothing Then
-                       If gyökér.OpenSubKey(új) IsNot Nothing Then gyökér.DeleteSubKeyTree(új)
+                       gyökér.DeleteSubKeyTree(új, False)
                    ElseIf előtte Is Nothing Then
                        gyökér.OpenSubKey(kulcs, True).DeleteValue(név, False)
                    Else
                        gyökér.OpenSubKey(kulcs, True).SetValue(név, előtte)
                    End If
                End Sub
+    End Function
+
+    ' A lap gombjainak nevei sorban.
+    Public Function Gombnevek(ByVal lap As Integer) As String()
+        Return Enumerable.Range(0, Nr(lap) + 1).Select(Function(i) Név(lap, i)).ToArray()
     End Function
 
     Public Sub Mezőbe(ByVal o As Object, ByVal név As String, ByVal érték As Object)

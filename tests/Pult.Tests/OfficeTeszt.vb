@@ -23,11 +23,6 @@ Public Class OfficeTeszt
         Return mappa
     End Function
 
-    ' Az 1. lap gombjainak nevei sorban.
-    Private Shared Function Nevek() As String()
-        Return Enumerable.Range(0, Nr(1) + 1).Select(Function(i) Név(1, i)).ToArray()
-    End Function
-
     <Fact>
     Public Sub Első_futáskor_a_keresés_kitölti_az_Office_lapot_és_törli_a_jelzőt()
         UI(Sub()
@@ -36,7 +31,7 @@ Public Class OfficeTeszt
                Főablak.Mentés()
                Főablak.Form1_Load(Főablak, EventArgs.Empty)
                ' A gépen már meglévő (pl. Visio) találatok a két program után jönnek.
-               Assert.Equal({"Microsoft Word", "Microsoft Excel"}, Nevek().Take(2))
+               Assert.Equal({"Microsoft Word", "Microsoft Excel"}, Gombnevek(1).Take(2))
                Assert.Equal("Office -2007", Lapnév(1))
                Assert.False(Mező(Főablak, "elsőfutás"))
                Dim ini() As String = File.ReadAllLines("Data.ini")
@@ -50,14 +45,14 @@ Public Class OfficeTeszt
                Dim mappa As String = OfficeMappa()
                ' A keresés találatai ezen a gépen (a két programon kívül a már meglévők is).
                Főablak.Office()
-               Dim talált() As String = Nevek()
+               Dim talált() As String = Gombnevek(1)
                Nr(1) = 2
                Cél(1, 0) = mappa & "\Winword.exe" : Név(1, 0) = "Microsoft Word"
                Cél(1, 1) = "/tmp/sajat.sh" : Név(1, 1) = "sajat"
                Cél(1, 2) = "/régi/Outlook.exe" : Név(1, 2) = "Microsoft Outlook"
                Válaszol(Sub(f) Gomb(f, "OK").PerformClick())
                Hív(Főablak, "mnuOffice_Click", Nothing, EventArgs.Empty)
-               Assert.Equal(talált.Concat({"sajat"}), Nevek())
+               Assert.Equal(talált.Concat({"sajat"}), Gombnevek(1))
                Assert.Equal("/tmp/sajat.sh", Cél(1, Nr(1)))
            End Sub)
     End Sub

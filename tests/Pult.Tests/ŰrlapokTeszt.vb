@@ -71,7 +71,7 @@ Public Class ŰrlapokTeszt
     <Fact>
     Public Sub Indítás_Windowszal_beírja_és_törli_a_Run_értéket_a_Mégse_semmit_sem_változtat()
         UI(Sub()
-               Const kulcs As String = "HKEY_CURRENT_USER\SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
+               Const kulcs As String = "HKEY_CURRENT_USER\" & Run
                Dim visszaállít As Action = RegistryÁllapot(Microsoft.Win32.Registry.CurrentUser, Run, "Pult")
                Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Run).Close()
                Dim s As Global.Pult.Setup = Nothing
