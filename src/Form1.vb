@@ -12,8 +12,8 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Any exception stops the whole load, so the tabs after the failing step stay empty; a WMI
-        ' property that comes back as Nothing makes its ToString throw.
+        ' Any exception stops the whole load, so the tabs after the failing step stay empty. A WMI
+        ' property that is not reported comes back as Nothing, which Convert.ToString turns into "".
         Try
 
             ' OS -info
@@ -43,44 +43,45 @@ Public Class Form1
             Dim takassag As ManagementObjectCollection = processzor.Get()
             For Each info In takassag
 
-                ' Indexes 0 to 17 follow the order of the Add calls; inserting or moving a row
-                ' means renumbering every index after it.
+                ' Each processor gets 18 rows from Sor on; the offsets 0 to 17 follow the order of
+                ' the Add calls, so inserting or moving a row means renumbering every offset after it.
+                Dim Sor As Integer = ListView2.Items.Count
                 ListView2.Items.Add("Address Width")
-                ListView2.Items(0).SubItems.Add(info("AddressWidth").ToString)
+                ListView2.Items(Sor + 0).SubItems.Add(Convert.ToString(info("AddressWidth")))
                 ListView2.Items.Add("Architecture")
-                ListView2.Items(1).SubItems.Add(info("Architecture").ToString)
+                ListView2.Items(Sor + 1).SubItems.Add(Convert.ToString(info("Architecture")))
                 ListView2.Items.Add("Availability")
-                ListView2.Items(2).SubItems.Add(info("Availability").ToString)
+                ListView2.Items(Sor + 2).SubItems.Add(Convert.ToString(info("Availability")))
                 ListView2.Items.Add("CPU Status")
-                ListView2.Items(3).SubItems.Add(info("CpuStatus").ToString)
+                ListView2.Items(Sor + 3).SubItems.Add(Convert.ToString(info("CpuStatus")))
                 ListView2.Items.Add("Processzor Órajel [Mhz]")
-                ListView2.Items(4).SubItems.Add(info("CurrentClockSpeed").ToString)
+                ListView2.Items(Sor + 4).SubItems.Add(Convert.ToString(info("CurrentClockSpeed")))
                 ListView2.Items.Add("Data Width")
-                ListView2.Items(5).SubItems.Add(info("DataWidth").ToString)
+                ListView2.Items(Sor + 5).SubItems.Add(Convert.ToString(info("DataWidth")))
                 ListView2.Items.Add("Leírás")
-                ListView2.Items(6).SubItems.Add(info("Description").ToString)
+                ListView2.Items(Sor + 6).SubItems.Add(Convert.ToString(info("Description")))
                 ListView2.Items.Add("Device ID")
-                ListView2.Items(7).SubItems.Add(info("DeviceID").ToString)
+                ListView2.Items(Sor + 7).SubItems.Add(Convert.ToString(info("DeviceID")))
                 ListView2.Items.Add("Ext Clock")
-                ListView2.Items(8).SubItems.Add(info("ExtClock").ToString)
+                ListView2.Items(Sor + 8).SubItems.Add(Convert.ToString(info("ExtClock")))
                 ListView2.Items.Add("Family")
-                ListView2.Items(9).SubItems.Add(info("Family").ToString)
+                ListView2.Items(Sor + 9).SubItems.Add(Convert.ToString(info("Family")))
                 ListView2.Items.Add("L2 Cache Size")
-                ListView2.Items(10).SubItems.Add(info("L2CacheSize").ToString)
+                ListView2.Items(Sor + 10).SubItems.Add(Convert.ToString(info("L2CacheSize")))
                 ListView2.Items.Add("Gyártó")
-                ListView2.Items(11).SubItems.Add(info("Manufacturer").ToString)
+                ListView2.Items(Sor + 11).SubItems.Add(Convert.ToString(info("Manufacturer")))
                 ListView2.Items.Add("Név")
-                ListView2.Items(12).SubItems.Add(LTrim(info("Name").ToString))
+                ListView2.Items(Sor + 12).SubItems.Add(LTrim(Convert.ToString(info("Name"))))
                 ListView2.Items.Add("Processzor Id")
-                ListView2.Items(13).SubItems.Add(info("ProcessorId").ToString)
+                ListView2.Items(Sor + 13).SubItems.Add(Convert.ToString(info("ProcessorId")))
                 ListView2.Items.Add("Processzor Típus")
-                ListView2.Items(14).SubItems.Add(info("ProcessorType").ToString)
+                ListView2.Items(Sor + 14).SubItems.Add(Convert.ToString(info("ProcessorType")))
                 ListView2.Items.Add("CPU Foglalat")
-                ListView2.Items(15).SubItems.Add(info("SocketDesignation").ToString)
+                ListView2.Items(Sor + 15).SubItems.Add(Convert.ToString(info("SocketDesignation")))
                 ListView2.Items.Add("Status Information")
-                ListView2.Items(16).SubItems.Add(info("StatusInfo").ToString)
+                ListView2.Items(Sor + 16).SubItems.Add(Convert.ToString(info("StatusInfo")))
                 ListView2.Items.Add("Verzió")
-                ListView2.Items(17).SubItems.Add(info("Version").ToString)
+                ListView2.Items(Sor + 17).SubItems.Add(Convert.ToString(info("Version")))
 
             Next
 
@@ -91,19 +92,19 @@ Public Class Form1
             For Each info In suskamester
 
                 ListView3.Items.Add("Leírás")
-                ListView3.Items(0).SubItems.Add(info("Description").ToString)
+                ListView3.Items(0).SubItems.Add(Convert.ToString(info("Description")))
                 ListView3.Items.Add("Hosting Board")
-                ListView3.Items(1).SubItems.Add(info("HostingBoard").ToString)
+                ListView3.Items(1).SubItems.Add(Convert.ToString(info("HostingBoard")))
                 ListView3.Items.Add("Gyártó")
-                ListView3.Items(2).SubItems.Add(info("Manufacturer").ToString)
+                ListView3.Items(2).SubItems.Add(Convert.ToString(info("Manufacturer")))
                 ListView3.Items.Add("Név")
-                ListView3.Items(3).SubItems.Add(info("Name").ToString)
+                ListView3.Items(3).SubItems.Add(Convert.ToString(info("Name")))
                 ListView3.Items.Add("Powered On")
-                ListView3.Items(4).SubItems.Add(info("PoweredOn").ToString)
+                ListView3.Items(4).SubItems.Add(Convert.ToString(info("PoweredOn")))
                 ListView3.Items.Add("Gyártmány")
-                ListView3.Items(5).SubItems.Add(info("Product").ToString)
+                ListView3.Items(5).SubItems.Add(Convert.ToString(info("Product")))
                 ListView3.Items.Add("Sorozatszám")
-                ListView3.Items(6).SubItems.Add(info("SerialNumber").ToString)
+                ListView3.Items(6).SubItems.Add(Convert.ToString(info("SerialNumber")))
 
             Next
 

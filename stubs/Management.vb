@@ -3,7 +3,8 @@
 ' ManagementObject's values by property name, for Win32_OperatingSystem, Win32_Processor and
 ' Win32_BaseBoard. The values are read from this machine (/proc/cpuinfo, /etc/os-release,
 ' /sys/class/dmi/id, /sys/devices/system/cpu, Environment). A fact the machine does not hold, and
-' any unknown property name, is "" (never Nothing: the forms call ToString on every value).
+' any unknown property name, is ""; a property that Linux does not expose at all (ExtClock,
+' SocketDesignation, HostingBoard) is Nothing, as WMI leaves an unreported property null.
 Namespace Global.System.Management
 
     Public Class ManagementObjectSearcher
@@ -91,14 +92,14 @@ Namespace Global.System.Management
                 {"DataWidth", szélesség},
                 {"Description", If(család = "", "", archNév & " Family " & család & " Model " & modell & " Stepping " & lépcső)},
                 {"DeviceID", "CPU0"},
-                {"ExtClock", ""},
+                {"ExtClock", Nothing},
                 {"Family", család},
                 {"L2CacheSize", l2},
                 {"Manufacturer", gyártó},
                 {"Name", Érték(cpu, "model name", "")},
                 {"ProcessorId", azonosító},
                 {"ProcessorType", 3},
-                {"SocketDesignation", ""},
+                {"SocketDesignation", Nothing},
                 {"StatusInfo", If(be, 3, 2)},
                 {"Version", If(modell = "", "", "Model " & modell & ", Stepping " & lépcső)}}
         End Function
@@ -114,7 +115,7 @@ Namespace Global.System.Management
                 {"Manufacturer", Olvas(dmi & "board_vendor").Trim()},
                 {"Product", Olvas(dmi & "board_name").Trim()},
                 {"SerialNumber", Olvas(dmi & "board_serial").Trim()},
-                {"HostingBoard", ""},
+                {"HostingBoard", Nothing},
                 {"PoweredOn", True}}
         End Function
 

@@ -29,6 +29,9 @@ Public Class HelyettesekTeszt
                    Assert.Contains(" Service Pack 0.0", f.ListView1.Items(1).SubItems(1).Text)
                    ' Az első három lista minden sora értéket kap; az IDE-soroknak a Mono registryjében nincs kulcsa.
                    Assert.All(listák.Take(3).SelectMany(Function(l) l.Items.Cast(Of ListViewItem)), Sub(i) Assert.Equal(2, i.SubItems.Count))
+                   ' A nem jelentett (Nothing) tulajdonság üres érték, és a sorok utána is kitöltődnek.
+                   Assert.Equal({"CPU Foglalat", ""}, f.ListView2.Items(15).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
+                   Assert.Equal({"Hosting Board", ""}, f.ListView3.Items(1).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
                    Assert.Equal({"Elsődleges IDE-0", "Elsődleges IDE-1", "Másodlagos IDE-0", "Másodlagos IDE-1"}, f.ListView4.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
                    Assert.All(f.ListView4.Items.Cast(Of ListViewItem), Sub(i) Assert.Equal(1, i.SubItems.Count))
                Finally
