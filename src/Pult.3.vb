@@ -165,19 +165,22 @@ Partial Public Class Pult
         ' is never read as the new version.
         IO.File.Delete("C:\Pult_ver.txt")
 
-        ' If the download fails it throws here, so the version check and the cleanup below do not
-        ' run.
-        My.Computer.Network.DownloadFile("http://users.example/renbevan/dat/Pult_ver.txt?atw_rnd=168741642", "C:\Pult_ver.txt")
+        ' A failed download (no network, unreachable server) skips the version check; the cleanup
+        ' below still runs.
+        Try
+            My.Computer.Network.DownloadFile("http://users.example/renbevan/dat/Pult_ver.txt?atw_rnd=168741642", "C:\Pult_ver.txt")
 
-        ''' Verzió figyelés
-        Version_2 = Val(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\Pult_ver.txt"))
-        Version_1 = Val((My.Computer.FileSystem.ReadAllText("C:\Pult_ver.txt")))
+            ''' Verzió figyelés
+            Version_2 = Val(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\Pult_ver.txt"))
+            Version_1 = Val((My.Computer.FileSystem.ReadAllText("C:\Pult_ver.txt")))
 
-        ' The update form opens only when the downloaded version is strictly higher than the local
-        ' one.
-        If Version_1 > Version_2 Then
-            frmFriss.Show(Me)
-        End If
+            ' The update form opens only when the downloaded version is strictly higher than the local
+            ' one.
+            If Version_1 > Version_2 Then
+                frmFriss.Show(Me)
+            End If
+        Catch
+        End Try
 
         IO.File.Delete("C:\Pult_ver.txt")
 

@@ -66,6 +66,10 @@ Public Class HelyettesekTeszt
                    VerziótSzolgál(szállított)
                    Főablak.Form1_Load(Főablak, EventArgs.Empty)
                    Assert.Empty(Application.OpenForms.OfType(Of Global.Pult.frmFriss))
+                   ' Sikertelen letöltés (a kiszolgáló 404-et ad): a betöltés hiba nélkül végigfut.
+                   File.Delete(Path.Combine(SzerverMappa, "renbevan", "dat", "Pult_ver.txt"))
+                   Főablak.Form1_Load(Főablak, EventArgs.Empty)
+                   Assert.Empty(Application.OpenForms.OfType(Of Global.Pult.frmFriss))
                Finally
                    VerziótSzolgál(szállított)
                    For Each f In Application.OpenForms.OfType(Of Global.Pult.frmFriss).ToList()
