@@ -370,7 +370,12 @@ Partial Public Class Pult
 
         If Válasz = DialogResult.OK Then
 
+            ' Office() leaves before it resets Nr(1) when no Office folder exists; the -2 that it
+            ' then leaves shows that, and the page stays as it was instead of getting its dragged
+            ' buttons appended a second time.
+            Nr(1) = -2
             Office()
+            If Nr(1) = -2 Then Nr(1) = ÖsszesUres : Exit Sub
 
 
             'Volt-e üres hely?

@@ -42,6 +42,16 @@ Public Class OfficeTeszt
     <Fact>
     Public Sub Újrakereséskor_a_ráhúzott_gombok_maradnak_a_régi_találatok_nem_duplázódnak()
         UI(Sub()
+               ' Office mappa nélkül (ha a gépen nincs) a lap változatlan marad.
+               Dim office As String = Path.Combine(Microsoft.VisualBasic.FileIO.SpecialDirectories.ProgramFiles, "Microsoft Office", "Office")
+               If Not Enumerable.Range(7, 9).Any(Function(v) Directory.Exists(office & v)) Then
+                   Nr(1) = 1
+                   Cél(1, 0) = "/tmp/sajat.sh" : Név(1, 0) = "sajat"
+                   Cél(1, 1) = "/tmp/Notepad.exe" : Név(1, 1) = "Jegyzettömb"
+                   Válaszol(Sub(f) Gomb(f, "OK").PerformClick())
+                   Hív(Főablak, "mnuOffice_Click", Nothing, EventArgs.Empty)
+                   Assert.Equal({"sajat", "Jegyzettömb"}, Gombnevek(1))
+               End If
                Dim mappa As String = OfficeMappa()
                ' A keresés találatai ezen a gépen (a két programon kívül a már meglévők is).
                Főablak.Office()
