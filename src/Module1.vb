@@ -213,9 +213,8 @@ Module Module1
         Esemeny = Események.RTB1.Text
         Dim ss As Integer = InStr(Esemeny, "Sportesemények:")
         ' Keeps only the text before "Sportesemények:" and also drops the two characters ahead of
-        ' it. If the marker is absent, InStr returns 0 and Left gets a negative length, which
-        ' throws.
-        Esemeny = Left(Esemeny, ss - 3)
+        ' it. A file without the marker is kept whole.
+        If ss > 0 Then Esemeny = Left(Esemeny, ss - 3)
 
     End Sub
 

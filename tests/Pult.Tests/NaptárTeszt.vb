@@ -16,6 +16,19 @@ Public Class NaptárTeszt
                Assert.Equal("A mai nap eseményei:", Főablak.ToolTip1.ToolTipTitle)
                Assert.StartsWith(rtf.Text.Substring(0, rtf.Text.IndexOf("Sportesemények:")).TrimEnd() & vbCrLf, tipp)
                Assert.EndsWith(Főablak.lblNap.Text, tipp)
+               ' Sportesemények nélküli napi fájl: az egész szöveg a nap eseménye.
+               Dim mappa = Path.Combine(Munkamappa, "napok-próba")
+               Dim régi = App_path
+               Try
+                   Directory.CreateDirectory(Path.Combine(mappa, "Napok", hónap))
+                   File.WriteAllText(Path.Combine(mappa, "Napok", hónap, Today.Day & ".rtf"), "{\rtf1\ansi Csak esemény.\par}")
+                   App_path = mappa
+                   Mai_esemenyek()
+                   Assert.Equal("Csak esemény.", Esemeny.TrimEnd())
+               Finally
+                   App_path = régi
+                   Directory.Delete(mappa, True)
+               End Try
            End Sub)
     End Sub
 
