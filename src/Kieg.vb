@@ -51,10 +51,12 @@ Public Class Kieg
                 NetPanel2.BringToFront()
                 Label1.Text = e.Item.Text
                 Try
-                    ' A missing or unreadable note file is ignored, and the editor keeps whatever
-                    ' it already holds.
+                    ' A missing or unreadable note file is not opened: the editor is emptied and
+                    ' Label1 cleared, so no save writes the previous note's text under its name.
                     RTB1.LoadFile(App_path & "Jegyzetek\" & Label1.Text & ".rtf")
                 Catch
+                    RTB1.Clear()
+                    Label1.Text = ""
                 End Try
                 Exit Select
         End Select
@@ -67,6 +69,11 @@ Public Class Kieg
         Try
             ' InputBox returns "" on Cancel, so no note is created.
             If Len(Jnev) > 0 Then
+                ' An existing note of that title is kept, not overwritten with an empty one.
+                If File.Exists(App_path & "Jegyzetek\" & Jnev & ".rtf") Then
+                    MsgBox("Már van ilyen című jegyzet: " & Jnev, MsgBoxStyle.Exclamation, "Jegyzetcím.")
+                    Exit Sub
+                End If
                 Label1.Text = Jnev
                 RTB1.Clear()
                 Dim image As System.Drawing.Image
@@ -78,6 +85,10 @@ Public Class Kieg
                 NetButton2.Enabled = True
             End If
         Catch
+            ' A title that is no valid file name cannot be saved: the list and Label1 are rebuilt
+            ' from the folder, so the bad name does not stay open.
+            MsgBox("Ezzel a címmel nem menthető a jegyzet: " & Jnev, MsgBoxStyle.Exclamation, "Jegyzetcím.")
+            Frissítés()
         End Try
     End Sub
 

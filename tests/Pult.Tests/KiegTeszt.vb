@@ -69,8 +69,8 @@ Public Class KiegTeszt
            End Sub)
     End Sub
 
-    ' Hibát fog: a Törlés a Nem válasz után is üríti a szerkesztőt, és az azonos nevű Új üres
-    ' jegyzettel írja felül a meglévőt; mindkettő után a következő mentés üres szöveget ír a fájlba.
+    ' Hibát fog: a Törlés a Nem válasz után is ürítette a szerkesztőt, és a következő mentés üres
+    ' szöveget írt a fájlba.
     <Fact>
     Public Sub Nem_válasznál_a_jegyzet_szövege_megmarad()
         UI(Sub()
@@ -81,6 +81,45 @@ Public Class KiegTeszt
                Nyom(k.NetButton2)
                Nyom(Sor(k, "Jegyzetek..."))
                Assert.Contains("alma", File.ReadAllText(Jegyzet("KT_Marad")))
+           End Sub)
+    End Sub
+
+    ' Az Új a meglévő jegyzetet nem írja felül üressel, és nem duplázza; fájlnévnek nem való címnél
+    ' üzen, és a cím nem marad nyitva (a következő mentés nem dobna hibát).
+    <Fact>
+    Public Sub Az_Új_létező_vagy_fájlnévnek_nem_való_címre_üzen_és_nem_ír_felül()
+        UI(Sub()
+               Dim k = ÚjKieg()
+               ÚjJegyzet(k, "KT_Meglévő")
+               k.RTB1.Text = "alma"
+               Assert.True(ÚjJegyzetÜzenettel(k, "KT_Meglévő"))
+               Nyom(Sor(k, "Jegyzetek..."))
+               Assert.Contains("alma", File.ReadAllText(Jegyzet("KT_Meglévő")))
+               Assert.Equal(1, k.ExplorerBar1.Controls.Cast(Of Control).Count(Function(c) c.Text = "KT_Meglévő"))
+               Assert.True(ÚjJegyzetÜzenettel(k, "KT_a/b"))
+               Assert.Equal("", k.Label1.Text)
+               Assert.Null(Sor(k, "KT_a/b"))
+               Nyom(Sor(k, "Jegyzetek..."))
+           End Sub)
+    End Sub
+
+    ' Hibát fog: a be nem tölthető jegyzetre kattintva az előző jegyzet szövege maradt a
+    ' szerkesztőben, és a következő mentés az új néven írta ki.
+    <Fact>
+    Public Sub Be_nem_tölthető_jegyzetre_kattintva_nem_marad_nyitva_az_előző_szövege()
+        UI(Sub()
+               Dim k = ÚjKieg()
+               ' A nem .rtf fájl is elem lesz, de a KT_Szöveg.rtf nincs meg.
+               File.WriteAllText(Path.Combine(AppMappa, "Jegyzetek", "KT_Szöveg.txt"), "")
+               Hív(k, "Frissítés")
+               ÚjJegyzet(k, "KT_Előző")
+               k.RTB1.Text = "alma"
+               Nyom(Sor(k, "KT_Szöveg"))
+               Assert.Equal("", k.Label1.Text)
+               Assert.Equal("", k.RTB1.Text)
+               Nyom(Sor(k, "Jegyzetek..."))
+               Assert.False(File.Exists(Jegyzet("KT_Szöveg")))
+               Assert.Contains("alma", File.ReadAllText(Jegyzet("KT_Előző")))
            End Sub)
     End Sub
 
@@ -167,6 +206,22 @@ Public Class KiegTeszt
         Válaszol(Sub(f) BeírÉsOK(f, cím))
         Nyom(k.NetButton1)
     End Sub
+
+    ' Új jegyzet a címmel; az utána nyíló üzenetet OK-val zárja. True, ha nyílt üzenet.
+    Private Shared Function ÚjJegyzetÜzenettel(ByVal k As Global.Pult.Kieg, ByVal cím As String) As Boolean
+        Dim üzenet As Boolean = False
+        Dim második As Timer = Nothing
+        Válaszol(Sub(f)
+                     második = Válaszol(Sub(m)
+                                            üzenet = True
+                                            Gomb(m, "OK").PerformClick()
+                                        End Sub)
+                     BeírÉsOK(f, cím)
+                 End Sub)
+        Nyom(k.NetButton1)
+        második.Stop()
+        Return üzenet
+    End Function
 
     ' A vezérlő kattintása (a védett OnClick), ahogy az egér váltja ki.
     Private Shared Sub Nyom(ByVal c As Control)
