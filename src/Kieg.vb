@@ -151,13 +151,13 @@ Public Class Kieg
             FD1.Font = New Drawing.Font(Fontnév, Méret, Stílus)
             FD1.Color = RTB1.SelectionColor
             FD1.ShowColor = True
-            FD1.ShowDialog()
+            If FD1.ShowDialog() <> DialogResult.OK Then Exit Sub
             RTB1.SelectionFont = New Drawing.Font(FD1.Font.Name, _
                     FD1.Font.Size, FD1.Font.Style)
             RTB1.SelectionColor = FD1.Color
         Catch
             FD1.ShowColor = True
-            FD1.ShowDialog()
+            If FD1.ShowDialog() <> DialogResult.OK Then Exit Sub
             RTB1.SelectionFont = New Drawing.Font(FD1.Font.Name, _
                     FD1.Font.Size, FD1.Font.Style)
             RTB1.SelectionColor = FD1.Color

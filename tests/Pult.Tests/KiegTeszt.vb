@@ -153,6 +153,12 @@ Public Class KiegTeszt
                Válaszol(Sub(f) BetűOK(f, "12", "Italic"))
                Nyom(k.NetButton3)
                Assert.Equal(New Single() {12, 2}, {k.RTB1.SelectionFont.Size, k.RTB1.SelectionFont.Style})
+               ' Mégse: a vegyes kijelölés betűi nem változnak.
+               k.RTB1.Select(0, 10)
+               Válaszol(Sub(f) Gomb(f, "Cancel").PerformClick())
+               Nyom(k.NetButton3)
+               k.RTB1.Select(0, 2)
+               Assert.Equal(New Single() {20, 1}, {k.RTB1.SelectionFont.Size, k.RTB1.SelectionFont.Style})
            End Sub)
     End Sub
 
