@@ -36,8 +36,8 @@ Partial Public Class Pult
         ' Only a target whose fourth character from the end is a dot (a three-letter extension
         ' such as "b.exe") opens its containing folder. Any other target is opened as a folder
         ' itself. For "C:\a\b.exe" (10 characters) Mid reads position 7, which is the dot. A
-        ' target under four characters puts the start below 1, which Mid does not accept.
-        If Mid(Hová, Len(Hová) - 3, 1) = "." Then fn = ff.DirectoryName
+        ' target under four characters, such as a drive root "D:\", is opened as it is.
+        If Len(Hová) > 3 AndAlso Mid(Hová, Len(Hová) - 3, 1) = "." Then fn = ff.DirectoryName
 
         Process.Start(fn)
     End Sub
