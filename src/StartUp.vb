@@ -15,11 +15,13 @@ Module StartUp
                 ' is returned.
                 regSubKey = regRoot.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
                 regSubKey.SetValue(AppName, AppPath, Microsoft.Win32.RegistryValueKind.String)
+                regSubKey.Close()
                 StartUpInstall = True
             Else
                 regRoot = Microsoft.Win32.Registry.CurrentUser
                 regSubKey = regRoot.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
                 regSubKey.SetValue(AppName, AppPath, Microsoft.Win32.RegistryValueKind.String)
+                regSubKey.Close()
                 StartUpInstall = True
             End If
         Catch ex As Exception
@@ -36,11 +38,13 @@ Module StartUp
                 ' Passing False means an absent value raises no error, so True does not prove the
                 ' entry existed.
                 regSubKey.DeleteValue(AppName, False)
+                regSubKey.Close()
                 StartUpUnInstall = True
             Else
                 regRoot = Microsoft.Win32.Registry.CurrentUser
                 regSubKey = regRoot.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
                 regSubKey.DeleteValue(AppName, False)
+                regSubKey.Close()
                 StartUpUnInstall = True
             End If
         Catch ex As Exception
