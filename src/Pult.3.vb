@@ -435,7 +435,8 @@ Partial Public Class Pult
             Else
                 Process.Start(Cél(Lap, Gomb))
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox("Nem indítható: " & Cél(Lap, Gomb) & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Indítás")
             Exit Sub
         End Try
     End Sub
