@@ -206,7 +206,7 @@ Partial Public Class Pult
           N_X = Gmb(k).Location.X
           N_Y = Gmb(k).Location.Y
           lblJelző.Visible = True
-          If Gmb(Index).Width = 35 Then
+          If Gmb(k).Width = 35 Then
             lblJelző.Location = New Point(N_X, N_Y + 40)
           End If
           Exit For
