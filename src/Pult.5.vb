@@ -247,6 +247,7 @@ Partial Public Class Pult
         nRes = SHGetFileInfo(sTmp, 0, ShInf, System.Runtime.InteropServices.Marshal.SizeOf(ShInf), SHGFI_ICON)
          ImgList = Icon.FromHandle(ShInf.hIcon)
         Objektum.Image = ImgList.ToBitmap
+        DestroyIcon(ShInf.hIcon)
     End Sub
 
     Public Function GetTarget(ByVal strPath As String) As String

@@ -115,6 +115,8 @@ ByVal dwFileAttributes As Integer,
   ByVal uFlags As Integer
   ) As IntPtr
 
+    Private Declare Function DestroyIcon Lib "user32" (ByVal hIcon As IntPtr) As Boolean
+
     Private Declare Function AnimateWindow Lib "user32" (ByVal hwnd As Int32,
 ByVal dwTime As Integer, ByVal dwFlags As Integer) As Boolean
 
