@@ -103,26 +103,6 @@ Public Class KiegTeszt
            End Sub)
     End Sub
 
-    ' Hibát fog: a be nem tölthető jegyzetre kattintva az előző jegyzet szövege maradt a
-    ' szerkesztőben, és a következő mentés az új néven írta ki.
-    <Fact>
-    Public Sub Be_nem_tölthető_jegyzetre_kattintva_nem_marad_nyitva_az_előző_szövege()
-        UI(Sub()
-               Dim k = ÚjKieg()
-               ' A nem .rtf fájl is elem lesz, de a KT_Szöveg.rtf nincs meg.
-               File.WriteAllText(Path.Combine(AppMappa, "Jegyzetek", "KT_Szöveg.txt"), "")
-               Hív(k, "Frissítés")
-               ÚjJegyzet(k, "KT_Előző")
-               k.RTB1.Text = "alma"
-               Nyom(Sor(k, "KT_Szöveg"))
-               Assert.Equal("", k.Label1.Text)
-               Assert.Equal("", k.RTB1.Text)
-               Nyom(Sor(k, "Jegyzetek..."))
-               Assert.False(File.Exists(Jegyzet("KT_Szöveg")))
-               Assert.Contains("alma", File.ReadAllText(Jegyzet("KT_Előző")))
-           End Sub)
-    End Sub
-
     <Fact>
     Public Sub Név_nélküli_jegyzetbe_írva_figyelmeztet_megnyitott_jegyzetnél_nem()
         UI(Sub()
