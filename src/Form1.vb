@@ -114,40 +114,40 @@ Public Class Form1
             Dim adatrendszer As String = "Hardware\DEVICEMAP\Scsi\Scsi Port 0\Scsi Bus 0\Target Id 0\Logical Unit Id 0"
             ' Port 0 is the primary IDE channel and Port 1 the secondary; Target Id 0 and 1 are
             ' the two devices on each channel.
-            Dim kulcs1 As RegistryKey = Registry.LocalMachine.OpenSubKey(adatrendszer.ToString)
+            Dim kulcs1 As RegistryKey = Registry.LocalMachine.OpenSubKey(adatrendszer)
             ListView4.Items.Add("Elsődleges IDE-0")
             ' OpenSubKey returns Nothing for a missing key, and the row then keeps only its label.
             If kulcs1 IsNot Nothing Then
-                ListView4.Items(0).SubItems.Add(kulcs1.GetValue(IndexTag.ToString))
+                ListView4.Items(0).SubItems.Add(kulcs1.GetValue(IndexTag))
                 ' Each key is closed before kulcs1 is pointed at the next path.
                 kulcs1.Close()
             End If
             adatrendszer = "Hardware\DEVICEMAP\Scsi\Scsi Port 0\Scsi Bus 0\Target Id 1\Logical Unit Id 0"
-            kulcs1 = Registry.LocalMachine.OpenSubKey(adatrendszer.ToString)
+            kulcs1 = Registry.LocalMachine.OpenSubKey(adatrendszer)
             ListView4.Items.Add("Elsődleges IDE-1")
             If kulcs1 IsNot Nothing Then
-                ListView4.Items(1).SubItems.Add(kulcs1.GetValue(IndexTag.ToString))
+                ListView4.Items(1).SubItems.Add(kulcs1.GetValue(IndexTag))
                 kulcs1.Close()
             End If
             adatrendszer = "Hardware\DEVICEMAP\Scsi\Scsi Port 1\Scsi Bus 0\Target Id 0\Logical Unit Id 0"
-            kulcs1 = Registry.LocalMachine.OpenSubKey(adatrendszer.ToString)
+            kulcs1 = Registry.LocalMachine.OpenSubKey(adatrendszer)
             ListView4.Items.Add("Másodlagos IDE-0")
             If kulcs1 IsNot Nothing Then
-                ListView4.Items(2).SubItems.Add(kulcs1.GetValue(IndexTag.ToString))
+                ListView4.Items(2).SubItems.Add(kulcs1.GetValue(IndexTag))
                 kulcs1.Close()
             End If
             adatrendszer = "Hardware\DEVICEMAP\Scsi\Scsi Port 1\Scsi Bus 0\Target Id 1\Logical Unit Id 0"
-            kulcs1 = Registry.LocalMachine.OpenSubKey(adatrendszer.ToString)
+            kulcs1 = Registry.LocalMachine.OpenSubKey(adatrendszer)
             ListView4.Items.Add("Másodlagos IDE-1")
             If kulcs1 IsNot Nothing Then
-                ListView4.Items(3).SubItems.Add(kulcs1.GetValue(IndexTag.ToString))
+                ListView4.Items(3).SubItems.Add(kulcs1.GetValue(IndexTag))
                 kulcs1.Close()
             End If
 
         Catch ex As Exception
             ' Only the message is shown; the form still opens with the rows filled before the
             ' failure.
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
 

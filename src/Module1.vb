@@ -53,7 +53,7 @@ Module Module1
     Function Windi(ByRef MH As String) As String
         Dim Res As String
         Dim Conp As String = "\Ikon\Fixed.png"
-        If Left(System.Environment.SystemDirectory.ToString, 1) = Left(MH, 1) Then
+        If Left(System.Environment.SystemDirectory, 1) = Left(MH, 1) Then
             Conp = "\Ikon\Fixed_Win.png"
         Else
             Dim Res1 As Boolean = mWin(MH)

@@ -14,7 +14,7 @@ Partial Public Class Pult
         For Each antiDriveInfo As IO.DriveInfo In My.Computer.FileSystem.Drives
             ' Names are stored in the order the drives are enumerated, which is the same order
             ' Drives.Item(x) uses elsewhere.
-            driveNames(i) = antiDriveInfo.Name.ToString
+            driveNames(i) = antiDriveInfo.Name
             i += 1
         Next
 
@@ -172,7 +172,7 @@ Partial Public Class Pult
 
             ''' Verzió figyelés
             Version_2 = Val(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\Pult_ver.txt"))
-            Version_1 = Val((My.Computer.FileSystem.ReadAllText("C:\Pult_ver.txt")))
+            Version_1 = Val(My.Computer.FileSystem.ReadAllText("C:\Pult_ver.txt"))
 
             ' The update form opens only when the downloaded version is strictly higher than the local
             ' one.

@@ -26,7 +26,7 @@ Partial Public Class Pult
         ' Rnd returns a value in [0, 1), so i falls in 0..V_max, the entries Vicc_olvas fills. For
         ' example, with V_max = 10 and Rnd = 0.95, Int(10.45) gives 10.
         Dim i As Integer = Int((V_max + 1) * Rnd())
-        ToolTip1.ToolTipTitle = CStr(i) & ". vicc."
+        ToolTip1.ToolTipTitle = i & ". vicc."
         ToolTip1.SetToolTip(pb_Vicc, Vicc(i))
 
     End Sub
