@@ -78,7 +78,7 @@ Public Class Kieg
                 RTB1.Clear()
                 Dim image As System.Drawing.Image
                 image = System.Drawing.Image.FromFile((App_path & "Ikon\Wordpad.png").Replace("\", IO.Path.DirectorySeparatorChar))
-                ExplorerBar1.Groups("2").Items.Add(Jnev, "2", image)
+                Group2.Items.Add(Jnev, "2", image)
                 ' Writes the new empty note to disk right away, so it exists as a file and
                 ' survives the next Frissítés.
                 Mentés()
@@ -110,7 +110,7 @@ Public Class Kieg
     End Sub
 
     Private Sub Frissítés()
-        ExplorerBar1.Groups("2").Items.Clear()
+        Group2.Items.Clear()
         RTB1.Clear()
         Label1.Text = ""
         Dim fajl As String
@@ -123,13 +123,13 @@ Public Class Kieg
         ' extension. GetFiles throws if the "Jegyzetek" folder does not exist.
         For Each fajl In Directory.GetFiles(App_path & "Jegyzetek\")
             Items = Path.GetFileNameWithoutExtension(fajl)
-            ExplorerBar1.Groups("2").Items.Add(Items, "2", image)
+            Group2.Items.Add(Items, "2", image)
             i = i + 1
         Next
         ' With no notes there is nothing to delete. The button is enabled again only when a new
         ' note is created.
         If i = 0 Then
-            ExplorerBar1.Groups("2").Items.Clear()
+            Group2.Items.Clear()
             NetButton2.Enabled = False
         End If
     End Sub

@@ -224,7 +224,7 @@ Partial Public Class Pult
         ' until they are removed.
         If mr = True Then
             Üzenet(1) = Microsoft.VisualBasic.Left(Now, 11)
-            Üzenet(2) = "Figyelem elmaradt figyelmeztetések vannak!" & Chr(13) & Chr(10) & "Valószínű, hogy ezen a nap(ok)on nem volt bekapcsolva" & " " & "az irányítópult!" & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "Amíg a listát nem törlöd ki, addig" & " " & "újból megjelenik ez a figyelmeztetés!"
+            Üzenet(2) = "Figyelem elmaradt figyelmeztetések vannak!" & vbCrLf & "Valószínű, hogy ezen a nap(ok)on nem volt bekapcsolva" & " " & "az irányítópult!" & vbCrLf & vbCrLf & "Amíg a listát nem törlöd ki, addig" & " " & "újból megjelenik ez a figyelmeztetés!"
             frmEml.Show()
         End If
     End Sub
@@ -404,16 +404,16 @@ Partial Public Class Pult
                 For i = 0 To 9
                     Gomb_ContextMenu.Items(i).Visible = False
                 Next
-                ' InStr with vbTextCompare ignores case. Items 10 and 11 show only for drives whose
-                ' tooltip mentions CD or DVD, and items 0–9 are hidden on this page.
+                ' InStr with vbTextCompare ignores case. The CD open and close items show only for
+                ' drives whose tooltip mentions CD or DVD, and items 0–9 are hidden on this page.
                 Dim k As Integer = InStr(T_tip(Gomb), "CD", vbTextCompare)
                 Dim j As Integer = InStr(T_tip(Gomb), "DVD", vbTextCompare)
                 If j > 0 Or k > 0 Then
-                    Gomb_ContextMenu.Items(10).Visible = True
-                    Gomb_ContextMenu.Items(11).Visible = True
+                    mnuCD_Open.Visible = True
+                    mnuCD_Close.Visible = True
                 Else
-                    Gomb_ContextMenu.Items(10).Visible = False
-                    Gomb_ContextMenu.Items(11).Visible = False
+                    mnuCD_Open.Visible = False
+                    mnuCD_Close.Visible = False
                 End If
 
                 Exit Sub
@@ -424,8 +424,8 @@ Partial Public Class Pult
             For i = 0 To 9
                 Gomb_ContextMenu.Items(i).Visible = True
             Next
-            Gomb_ContextMenu.Items(10).Visible = False
-            Gomb_ContextMenu.Items(11).Visible = False
+            mnuCD_Open.Visible = False
+            mnuCD_Close.Visible = False
             Exit Sub
         End If
         Try

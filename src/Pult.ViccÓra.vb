@@ -40,7 +40,7 @@ Partial Public Class Pult
     Private Sub lblÓra_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblÓra.MouseMove
         ' The title belongs to the whole shared ToolTip, so each hover handler sets its own.
         ToolTip1.ToolTipTitle = "A mai nap eseményei:"
-        ToolTip1.SetToolTip(lblÓra, Esemeny & ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "  További adatokért klikkelj a mai nap nevére. ->" & lblNap.Text)
+        ToolTip1.SetToolTip(lblÓra, Esemeny & vbCrLf & vbCrLf & "  További adatokért klikkelj a mai nap nevére. ->" & lblNap.Text)
     End Sub
 
     Private Sub lblNap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblNap.Click
