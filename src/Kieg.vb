@@ -36,13 +36,9 @@ Public Class Kieg
 
     Private Sub ExplorerBar1_ItemClick(ByVal sender As Object, ByVal e As Softgroup.NetExplorerBar.ItemClickEventArgs) Handles ExplorerBar1.ItemClick
         Mentés()
-        Dim VaLa As String
-        VaLa = e.Item.Key
-        Dim valasz As String
-        valasz = Strings.Left(VaLa, 1)
         ' The first character of the item key picks the panel. Keys are "1" or "2" here; a
         ' non-digit first character makes CInt throw.
-        Group = CInt(valasz)
+        Group = CInt(Strings.Left(e.Item.Key, 1))
         Select Case Group
             Case 1
                 NetPanel1.BringToFront()
@@ -114,7 +110,6 @@ Public Class Kieg
         RTB1.Clear()
         Label1.Text = ""
         Dim fajl As String
-        Dim Items As String = ""
         Dim i As Integer
         Dim image As System.Drawing.Image
         i = 0
@@ -122,8 +117,7 @@ Public Class Kieg
         ' Every file in the folder becomes an item, whatever its extension, shown without the
         ' extension. GetFiles throws if the "Jegyzetek" folder does not exist.
         For Each fajl In Directory.GetFiles(App_path & "Jegyzetek\")
-            Items = Path.GetFileNameWithoutExtension(fajl)
-            Group2.Items.Add(Items, "2", image)
+            Group2.Items.Add(Path.GetFileNameWithoutExtension(fajl), "2", image)
             i = i + 1
         Next
         ' With no notes there is nothing to delete. The button is enabled again only when a new

@@ -51,16 +51,13 @@ Module Module1
     ''' drive letter.
     ''' </summary>
     Function Windi(ByRef MH As String) As String
-        Dim Res As String
         Dim Conp As String = "\Ikon\Fixed.png"
         If Left(System.Environment.SystemDirectory, 1) = Left(MH, 1) Then
             Conp = "\Ikon\Fixed_Win.png"
         Else
-            Dim Res1 As Boolean = mWin(MH)
-            If Res1 = True Then Conp = "\Ikon\Fixed_Win_E.png"
+            If mWin(MH) Then Conp = "\Ikon\Fixed_Win_E.png"
         End If
-        Res = Conp
-        Return Res
+        Return Conp
     End Function
 
     ''' <summary>
@@ -118,19 +115,15 @@ Module Module1
     ''' </summary>
     Function Húsvét(ByVal Y As Integer)
         Dim Ae As Integer
-        Dim B1 As Date
         Ae = (((255 - (((11 * (Y Mod 19))))) - 21) Mod 30) + 21
-        B1 = New Date(Y, 3, 1).AddDays(Ae + (Ae > 48) + 6 - ((Y + Y \ 4 + Ae + (Ae > 48) + 1) Mod 7))
-        Return B1
+        Return New Date(Y, 3, 1).AddDays(Ae + (Ae > 48) + 6 - ((Y + Y \ 4 + Ae + (Ae > 48) + 1) Mod 7))
     End Function
 
 
     Function Hét_Napja()
-        Dim D_1 As Date
         Dim Nap2 As String = ""
-        D_1 = DateTime.Now
         ' DayOfWeek counts Sunday as 0, so after the shift Monday is 0 and Sunday is -1.
-        Select Case D_1.DayOfWeek - 1
+        Select Case DateTime.Now.DayOfWeek - 1
             Case 0
                 Nap2 = "Hétfő"
             Case 1
@@ -224,8 +217,7 @@ Module Module1
     ''' </summary>
     Function Ekezetlen(ByVal T As String) As String
         Dim Bet As String
-        Dim H As Integer = 1
-        For r = H To Len(T)
+        For r = 1 To Len(T)
             Bet = Mid(T, r, 1)
             If Bet = "á" Then
                 Mid(T, r, 1) = "a"

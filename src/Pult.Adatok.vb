@@ -235,18 +235,13 @@ Partial Public Class Pult
     Private Sub AddIcon(ByVal Namedir As String, ByRef Objektum As PictureBox)
         ' Any failure while fetching the icon is ignored, and the button keeps its previous image.
         On Error Resume Next
-        Dim sTmp As String
         Dim ShInf As New SHFILEINFO
-        Dim nRes As IntPtr
-        Dim ImgList As Icon
         ' The string fields are pre-filled with NULs to fixed lengths. 260 is MAX_PATH.
         ShInf.szDisplayName = New String(Chr(0), 260)
         ShInf.szTypeName = New String(Chr(0), 80)
-        sTmp = Namedir.ToString
         ' SHGFI_ICON makes the shell fill hIcon with a handle to the file's icon.
-        nRes = SHGetFileInfo(sTmp, 0, ShInf, System.Runtime.InteropServices.Marshal.SizeOf(ShInf), SHGFI_ICON)
-         ImgList = Icon.FromHandle(ShInf.hIcon)
-        Objektum.Image = ImgList.ToBitmap
+        SHGetFileInfo(Namedir, 0, ShInf, System.Runtime.InteropServices.Marshal.SizeOf(ShInf), SHGFI_ICON)
+        Objektum.Image = Icon.FromHandle(ShInf.hIcon).ToBitmap
         DestroyIcon(ShInf.hIcon)
     End Sub
 

@@ -187,33 +187,31 @@ Partial Public Class Pult
     End Sub
 
     Private Sub Emlékeztető()
-        Dim son, a, b As String
-        a = App_path & "\Reminder\"
+        Dim Fájl, Dátum As String
         Dim mr As Boolean = False
-        For Each son In Directory.GetFiles(a)
-            b = son
+        For Each Fájl In Directory.GetFiles(App_path & "\Reminder\")
             ' Takes the last 15 characters of the path, and the next line keeps the first 11 of
             ' them. That drops a 4-character extension such as ".txt" and leaves the date part of
             ' the file name.
-            son = Microsoft.VisualBasic.Right(son, 15)
-            son = Microsoft.VisualBasic.Left(son, 11)
+            Dátum = Microsoft.VisualBasic.Right(Fájl, 15)
+            Dátum = Microsoft.VisualBasic.Left(Dátum, 11)
 
             ' Now is turned into text in the current culture and its first 11 characters are
             ' compared with the name. So reminder file names must hold the date in the same
             ' format, and the ">" test finds past dates only when that format sorts year first.
             ' Option Compare Text makes the comparison case-insensitive.
-            If Microsoft.VisualBasic.Left(Now, 11) > son Then
+            If Microsoft.VisualBasic.Left(Now, 11) > Dátum Then
                 mr = True
             End If
 
-            If Microsoft.VisualBasic.Left(Now, 11) = son Then
+            If Microsoft.VisualBasic.Left(Now, 11) = Dátum Then
                 ' Ha egy fájl egyezik a mai napi dátummmal akkor feltölti és törli ezt
                 ' a fájlt
-                Üzenet(0) = b
-                Üzenet(1) = son
-                Üzenet(2) = My.Computer.FileSystem.ReadAllText(b)
+                Üzenet(0) = Fájl
+                Üzenet(1) = Dátum
+                Üzenet(2) = My.Computer.FileSystem.ReadAllText(Fájl)
                 frmEml.Show()
-                My.Computer.FileSystem.DeleteFile(b)
+                My.Computer.FileSystem.DeleteFile(Fájl)
                 ' Only one file matching today is shown and deleted per call. Any others wait for
                 ' later ticks, and the missed-reminder notice below is skipped while a match
                 ' exists.
@@ -248,25 +246,21 @@ Partial Public Class Pult
         Dim Info As String = ""
         Dim nSzabad As Double = 0
         Dim nTotal As Double = 0
-        Dim driveType As String
-        Dim bReady As Boolean
 
         For x = 0 To DCount - 1
             Method(x, 1) = My.Computer.FileSystem.Drives.Item(x).DriveType.ToString
             SumSizeF = 0
             SumSize = 0
-            bReady = My.Computer.FileSystem.Drives.Item(x).IsReady
-            If bReady Then
+            If My.Computer.FileSystem.Drives.Item(x).IsReady Then
                 ' Byte counts divided by 1024 three times give GiB. A drive that is not ready adds
                 ' 0 to both sums.
                 SumSizeF = My.Computer.FileSystem.Drives.Item(x).TotalSize / 1024 / 1024 / 1024
                 SumSize = My.Computer.FileSystem.Drives.Item(x).AvailableFreeSpace / 1024 / 1024 / 1024
             End If
-            driveType = Method(x, 1)
 
             ' Only fixed drives count toward the total, so removable, optical and network drives
             ' never affect the bar.
-            If driveType = "Fixed" Then
+            If Method(x, 1) = "Fixed" Then
                 nTotal += SumSizeF
                 nSzabad += SumSize
             End If
@@ -348,9 +342,7 @@ Partial Public Class Pult
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Nothing is updated while minimized, which spares the repeated drive queries.
         If WindowState = FormWindowState.Minimized Then Exit Sub
-        Dim dt As Date
-        dt = Date.Now
-        lblÓra.Text = dt
+        lblÓra.Text = Date.Now
         ' Page 0 is the drive page. On any other page the 13 drive bars and their labels are
         ' hidden before the page is redrawn.
         If Lap = 0 Then

@@ -76,7 +76,7 @@ Partial Public Class Pult
 
         Dim prgName(12) As String
         Dim ok As Boolean
-        Dim fájlnévhossz(15) As String, i, v0 As Integer
+        Dim fájlnévhossz(15) As String, i As Integer
         Dim FILE_NAME As String = ""
 
         prgName(1) = "Microsoft Word"
@@ -147,8 +147,6 @@ Partial Public Class Pult
         Lapnév(1) = "Office " & fájlnévhossz(verzió)
         Oldal(1).Text = "Office " & fájlnévhossz(verzió)
 
-        v0 = verzió
-
         ' Nr(1) holds the index of the last filled slot, so -1 marks an empty page and the first
         ' program found goes into slot 0.
         Nr(1) = -1
@@ -156,7 +154,7 @@ Partial Public Class Pult
         ' Only Prg(1) to Prg(8) are looked for in the Office folder. Visio has its own folder and
         ' is searched below.
         For i = 1 To 8
-            FILE_NAME = hely & v0 & "\" & Prg(i)
+            FILE_NAME = hely & verzió & "\" & Prg(i)
             ok = File.Exists(FILE_NAME)
             If ok Then
                 Nr(1) = Nr(1) + 1  '.Cél [1..38, 0..38]
@@ -457,10 +455,7 @@ Megtelt:
     End Sub
 
     Private Sub ConnectedStatusLabel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ConnectedStatusLabel.MouseMove
-        Dim IPAdresse, IP As String
-        IPAdresse = GetIPAddress()
-        IP = "Internetkapcsolat. IP: " & IPAdresse
-        ToolTip1.ToolTipTitle = IP
+        ToolTip1.ToolTipTitle = "Internetkapcsolat. IP: " & GetIPAddress()
     End Sub
 
     Public Function GetIPAddress() As String
@@ -470,11 +465,8 @@ Megtelt:
         On Error Resume Next
 
 
-        Dim IPAdresse As String
         With Dns.GetHostByName(Dns.GetHostName)
-            Dim TmpIPA As New IPAddress(.AddressList(0).Address)
-            IPAdresse = TmpIPA.ToString
-            Return IPAdresse
+            Return New IPAddress(.AddressList(0).Address).ToString
 
         End With
     End Function
@@ -665,13 +657,12 @@ Megtelt:
 
     Public Function Anyáknapja()
         ' it's the first sunday of May
-        Dim i, nap As Integer
+        Dim nap As Integer
         ' Counts forward from 1 May to the first Sunday. If 1 May is a Sunday, nap stays at its
         ' default 0 and 1 May itself is returned. Example: 1 May on a Wednesday gives +4, which is
         ' 5 May. The year comes from Now, not from Év.
         Dim YY As New DateTime(Now.Year, 5, 1)
-        i = Convert.ToInt32(YY.DayOfWeek)
-        Select Case i
+        Select Case YY.DayOfWeek
             Case DayOfWeek.Monday
                 nap = 6
             Case DayOfWeek.Tuesday
@@ -689,13 +680,11 @@ Megtelt:
     End Function
     Public Function Gyereknap()
         ' it's the last sunday of May
-        Dim i As Integer
         Dim nap As Integer = 0
         ' Counts back from 31 May to the last Sunday of May. If 31 May is a Friday, nap is -5,
         ' giving 26 May; if it is a Sunday, nap stays 0.
         Dim YY As New DateTime(Now.Year, 5, 31)
-        i = Convert.ToInt32(YY.DayOfWeek)
-        Select Case i
+        Select Case YY.DayOfWeek
             Case DayOfWeek.Monday
                 nap = -1
             Case DayOfWeek.Tuesday
@@ -713,12 +702,10 @@ Megtelt:
     End Function
     Public Function Nyári()
         ' it's the last sunday of March
-        Dim i As Integer
         Dim nap As Integer = 0
         ' Same backward count from 31 March, giving the last Sunday of March.
         Dim YY As New DateTime(Now.Year, 3, 31)
-        i = Convert.ToInt32(YY.DayOfWeek)
-        Select Case i
+        Select Case YY.DayOfWeek
             Case DayOfWeek.Monday
                 nap = -1
             Case DayOfWeek.Tuesday
@@ -736,12 +723,10 @@ Megtelt:
     End Function
     Public Function Téli()
         ' it's the last sunday of October
-        Dim i As Integer
         Dim nap As Integer = 0
         ' Same backward count from 31 October, giving the last Sunday of October.
         Dim YY As New DateTime(Now.Year, 10, 31)
-        i = Convert.ToInt32(YY.DayOfWeek)
-        Select Case i
+        Select Case YY.DayOfWeek
             Case DayOfWeek.Monday
                 nap = -1
             Case DayOfWeek.Tuesday
@@ -762,12 +747,8 @@ Megtelt:
     End Sub
 
     Private Sub Lap_Hang(ByVal Hang As Integer)
-        Dim Fájl As String = ""
-
-        Fájl = App_path & "\Sound\" & Hang & ".wav"
-
         ' WaitToComplete blocks the UI thread until the sound ends. Hang names the file, so 3
         ' plays "\Sound\3.wav".
-        My.Computer.Audio.Play(Fájl, AudioPlayMode.WaitToComplete)
+        My.Computer.Audio.Play(App_path & "\Sound\" & Hang & ".wav", AudioPlayMode.WaitToComplete)
     End Sub
 End Class

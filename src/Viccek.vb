@@ -4,8 +4,7 @@ Public Class Viccek
     Private Sub Vicc_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         RTbox.Text = ""
-        Dim asd As String = My.Computer.FileSystem.ReadAllText(App_path & "\v.txt")
-        RTbox.Text = asd
+        RTbox.Text = My.Computer.FileSystem.ReadAllText(App_path & "\v.txt")
 
     End Sub
 
