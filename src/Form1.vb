@@ -40,8 +40,8 @@ Public Class Form1
             ' Processzor-info
 
             Dim processzor As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_Processor")
-            Dim takassag As ManagementObjectCollection = processzor.Get()
-            For Each info In takassag
+            Dim processzorok As ManagementObjectCollection = processzor.Get()
+            For Each info In processzorok
 
                 ' Each processor gets 18 rows from Sor on; the offsets 0 to 17 follow the order of
                 ' the Add calls, so inserting or moving a row means renumbering every offset after it.
@@ -88,8 +88,8 @@ Public Class Form1
             ' Alaplap-adatok
 
             Dim alaplap As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_BaseBoard")
-            Dim suskamester As ManagementObjectCollection = alaplap.Get()
-            For Each info In suskamester
+            Dim alaplapok As ManagementObjectCollection = alaplap.Get()
+            For Each info In alaplapok
 
                 ListView3.Items.Add("Leírás")
                 ListView3.Items(0).SubItems.Add(Convert.ToString(info("Description")))
@@ -110,37 +110,37 @@ Public Class Form1
 
             ' Merevlemezek
 
-            Dim IndexTag As String = "Identifier"
-            Dim adatrendszer As String = "Hardware\DEVICEMAP\Scsi\Scsi Port 0\Scsi Bus 0\Target Id 0\Logical Unit Id 0"
+            Dim ÉrtékNév As String = "Identifier"
+            Dim kulcsÚt As String = "Hardware\DEVICEMAP\Scsi\Scsi Port 0\Scsi Bus 0\Target Id 0\Logical Unit Id 0"
             ' Port 0 is the primary IDE channel and Port 1 the secondary; Target Id 0 and 1 are
             ' the two devices on each channel.
-            Dim kulcs1 As RegistryKey = Registry.LocalMachine.OpenSubKey(adatrendszer)
+            Dim kulcs1 As RegistryKey = Registry.LocalMachine.OpenSubKey(kulcsÚt)
             ListView4.Items.Add("Elsődleges IDE-0")
             ' OpenSubKey returns Nothing for a missing key, and the row then keeps only its label.
             If kulcs1 IsNot Nothing Then
-                ListView4.Items(0).SubItems.Add(kulcs1.GetValue(IndexTag))
+                ListView4.Items(0).SubItems.Add(kulcs1.GetValue(ÉrtékNév))
                 ' Each key is closed before kulcs1 is pointed at the next path.
                 kulcs1.Close()
             End If
-            adatrendszer = "Hardware\DEVICEMAP\Scsi\Scsi Port 0\Scsi Bus 0\Target Id 1\Logical Unit Id 0"
-            kulcs1 = Registry.LocalMachine.OpenSubKey(adatrendszer)
+            kulcsÚt = "Hardware\DEVICEMAP\Scsi\Scsi Port 0\Scsi Bus 0\Target Id 1\Logical Unit Id 0"
+            kulcs1 = Registry.LocalMachine.OpenSubKey(kulcsÚt)
             ListView4.Items.Add("Elsődleges IDE-1")
             If kulcs1 IsNot Nothing Then
-                ListView4.Items(1).SubItems.Add(kulcs1.GetValue(IndexTag))
+                ListView4.Items(1).SubItems.Add(kulcs1.GetValue(ÉrtékNév))
                 kulcs1.Close()
             End If
-            adatrendszer = "Hardware\DEVICEMAP\Scsi\Scsi Port 1\Scsi Bus 0\Target Id 0\Logical Unit Id 0"
-            kulcs1 = Registry.LocalMachine.OpenSubKey(adatrendszer)
+            kulcsÚt = "Hardware\DEVICEMAP\Scsi\Scsi Port 1\Scsi Bus 0\Target Id 0\Logical Unit Id 0"
+            kulcs1 = Registry.LocalMachine.OpenSubKey(kulcsÚt)
             ListView4.Items.Add("Másodlagos IDE-0")
             If kulcs1 IsNot Nothing Then
-                ListView4.Items(2).SubItems.Add(kulcs1.GetValue(IndexTag))
+                ListView4.Items(2).SubItems.Add(kulcs1.GetValue(ÉrtékNév))
                 kulcs1.Close()
             End If
-            adatrendszer = "Hardware\DEVICEMAP\Scsi\Scsi Port 1\Scsi Bus 0\Target Id 1\Logical Unit Id 0"
-            kulcs1 = Registry.LocalMachine.OpenSubKey(adatrendszer)
+            kulcsÚt = "Hardware\DEVICEMAP\Scsi\Scsi Port 1\Scsi Bus 0\Target Id 1\Logical Unit Id 0"
+            kulcs1 = Registry.LocalMachine.OpenSubKey(kulcsÚt)
             ListView4.Items.Add("Másodlagos IDE-1")
             If kulcs1 IsNot Nothing Then
-                ListView4.Items(3).SubItems.Add(kulcs1.GetValue(IndexTag))
+                ListView4.Items(3).SubItems.Add(kulcs1.GetValue(ÉrtékNév))
                 kulcs1.Close()
             End If
 

@@ -23,10 +23,10 @@ Public Class Kieg
         ' Save before anything else, while Label1 still names the open note. Changing Label1 first
         ' would write the text under the wrong file name.
         Mentés()
-        Dim VaLa As String
-        VaLa = e.Group.Key
-        Group = CInt(Val(VaLa))
-        Select Case VaLa
+        Dim Kulcs As String
+        Kulcs = e.Group.Key
+        Group = CInt(Val(Kulcs))
+        Select Case Kulcs
             Case "1"
                 NetPanel1.BringToFront()
             Case "2"

@@ -35,7 +35,7 @@ Module Module1
     Public Gr As Boolean
 
     Public R0, G0, B0, R1, G1, B1, R2, G2, B2 As Integer
-    Public MyArray(12)() As String
+    Public Névnapok(12)() As String
     Public Gmb(38) As PictureBox
 
     Public Gomb As Byte = 0
@@ -50,14 +50,14 @@ Module Module1
     ''' letter only, and Option Compare Text makes that case-insensitive, so MH must begin with its
     ''' drive letter.
     ''' </summary>
-    Function Windi(ByRef MH As String) As String
-        Dim Conp As String = "\Ikon\Fixed.png"
+    Function MerevlemezIkon(ByRef MH As String) As String
+        Dim Ikon As String = "\Ikon\Fixed.png"
         If Left(System.Environment.SystemDirectory, 1) = Left(MH, 1) Then
-            Conp = "\Ikon\Fixed_Win.png"
+            Ikon = "\Ikon\Fixed_Win.png"
         Else
-            If mWin(MH) Then Conp = "\Ikon\Fixed_Win_E.png"
+            If VanWindows(MH) Then Ikon = "\Ikon\Fixed_Win_E.png"
         End If
-        Return Conp
+        Return Ikon
     End Function
 
     ''' <summary>
@@ -65,23 +65,23 @@ Module Module1
     ''' "D:\Windows\". The result is True only when entries 1 to 8 all exist, and the first missing
     ''' folder stops the check.
     ''' </summary>
-    Function mWin(ByVal MH) As Boolean
+    Function VanWindows(ByVal MH) As Boolean
         Dim Res As Boolean
         Dim WD As String
-        Dim Elems(10) As String
-        Elems(1) = "Windows\"
-        Elems(2) = "Windows\System32\"
-        Elems(3) = "Program Files\"
-        Elems(4) = "Program Files\Common Files\"
-        Elems(5) = "Program Files\Internet Explorer\"
-        Elems(6) = "Windows\Media\"
-        Elems(7) = "Windows\inf\"
-        Elems(8) = "Windows\Cursors\"
-        Elems(9) = "Windows\Fonts\"
-        Elems(10) = "Windows\Temp\"
+        Dim Mappák(10) As String
+        Mappák(1) = "Windows\"
+        Mappák(2) = "Windows\System32\"
+        Mappák(3) = "Program Files\"
+        Mappák(4) = "Program Files\Common Files\"
+        Mappák(5) = "Program Files\Internet Explorer\"
+        Mappák(6) = "Windows\Media\"
+        Mappák(7) = "Windows\inf\"
+        Mappák(8) = "Windows\Cursors\"
+        Mappák(9) = "Windows\Fonts\"
+        Mappák(10) = "Windows\Temp\"
         Res = False
         For r = 1 To 8
-            WD = MH & Elems(r)
+            WD = MH & Mappák(r)
             If DirExists(WD) = True Then
                 Res = True
             Else
@@ -153,13 +153,13 @@ Module Module1
         sr.BaseStream.Seek(0, SeekOrigin.Begin)
         Dim t As Integer = -1
         While sr.Peek() > -1
-            Dim bb = sr.ReadLine()
-            If bb = "<>" Then
+            Dim Sor = sr.ReadLine()
+            If Sor = "<>" Then
                 t = t + 1
-                bb = ""
+                Sor = ""
             End If
             ReDim Preserve Vicc(t)
-            Vicc(t) = Vicc(t) & bb & vbCrLf
+            Vicc(t) = Vicc(t) & Sor & vbCrLf
         End While
         sr.Close()
         V_max = t
@@ -204,10 +204,10 @@ Module Module1
         Esemény_file = App_path & "\Napok\" & txt_Honap & "\" & Nap & ".rtf"
         Események.RTB1.LoadFile(Esemény_file)
         Esemeny = Események.RTB1.Text
-        Dim ss As Integer = InStr(Esemeny, "Sportesemények:")
+        Dim SportHely As Integer = InStr(Esemeny, "Sportesemények:")
         ' Keeps only the text before "Sportesemények:" and also drops the two characters ahead of
         ' it. A file without the marker is kept whole.
-        If ss > 0 Then Esemeny = Left(Esemeny, ss - 3)
+        If SportHely > 0 Then Esemeny = Left(Esemeny, SportHely - 3)
 
     End Sub
 

@@ -8,15 +8,15 @@ Partial Public Class Pult
         Dim i As Integer
         Dim j As Integer
         Dim Readfromfile_Streamreader As System.IO.StreamReader
-        Dim FileStream2 As System.IO.FileStream
+        Dim Fájlfolyam As System.IO.FileStream
         Dim warning As String
         Dim t As String
         t = ""
         warning = ""
         ' FileMode.Open throws if Data.ini does not exist, so the file must be present before the
         ' first Init.
-        FileStream2 = New System.IO.FileStream("Data.ini", IO.FileMode.Open, IO.FileAccess.Read)
-        Readfromfile_Streamreader = New System.IO.StreamReader(FileStream2)
+        Fájlfolyam = New System.IO.FileStream("Data.ini", IO.FileMode.Open, IO.FileAccess.Read)
+        Readfromfile_Streamreader = New System.IO.StreamReader(Fájlfolyam)
         Readfromfile_Streamreader.BaseStream.Seek(0, IO.SeekOrigin.Begin)
 
         ' Each pass reads one complete record in the same order Mentés writes it. Any change to
@@ -106,32 +106,32 @@ Partial Public Class Pult
 
         ' The index is the month number, and element 0 of each month is its first day. February
         ' has 29 entries so that the leap day has a name.
-        MyArray(1) = New String() {"Fruzsina", "Ábel", "Genovéva; Benjámin", "Titusz; Leona", "Simon", "Boldizsár", "Attila; Ramóna", _
+        Névnapok(1) = New String() {"Fruzsina", "Ábel", "Genovéva; Benjámin", "Titusz; Leona", "Simon", "Boldizsár", "Attila; Ramóna", _
                                                     "Gyöngyvér", "Marcell", "Melánia", "Ágota", "Ernő", "Veronika", "Bódog", "Lóránt; Lóránd", "Gusztáv", "Antal; Antónia", "Piroska", "Sára; Márió", _
                                                     "Fábián; Sebestyén", "Ágnes", "Artúr; Vince", "Zelma; Rajmund", "Timót", "Pál", "Vanda; Paula", "Angelika", "Karola; Károly", "Adél", "Martina; Gerda", "Marcella"}
-        MyArray(2) = New String() {"Ignác", "Karolina; Aida", "Balázs", "Ráhel; Csenge", _
+        Névnapok(2) = New String() {"Ignác", "Karolina; Aida", "Balázs", "Ráhel; Csenge", _
                                                     "Ingrid; Ágota", "Dorottya; Dóra", "Tódor; Rómeó", "Aranka", "Abigél; Alex", "Elvira", "Bertold; Marietta", "Lídia; Livia", "Ella; Linda", "Bálint; Valentin", "Kolos; Georgina", "Julianna; Lilla", "Donát", "Bernadett", "Zsuzsanna", _
                                                     "Aladár; Álmos", "Eleonóra", "Gerzson", "Alfréd", "Mátyás", "Géza", "Edina", "Ákos; Bátor", "Elemér", "Szökőnap; Vince"}
-        MyArray(3) = New String() {"Albin", "Lujza", "Kornélia", "Kázmér", "Adorján; Adrián", "Leonóra; Inez", "Tamás", "Zoltán", "Franciska; Fanni", "Ildikó", "Szilárd", "Gergely", "Krisztián; Ajtony", "Matild", "Kristóf", "Henrietta", "Gertrúd; Patrik", "Sándor; Ede", _
+        Névnapok(3) = New String() {"Albin", "Lujza", "Kornélia", "Kázmér", "Adorján; Adrián", "Leonóra; Inez", "Tamás", "Zoltán", "Franciska; Fanni", "Ildikó", "Szilárd", "Gergely", "Krisztián; Ajtony", "Matild", "Kristóf", "Henrietta", "Gertrúd; Patrik", "Sándor; Ede", _
                            "József; Bánk", "Klaudia", "Benedek", "Beáta; Izolda", "Emőke", "Gábor; Karina", "Irén; Írisz", "Emánuel", "Hajnalka", "Johanna; Gedeon", "Auguszta", "Zalán", "Árpád"}
-        MyArray(4) = New String() {"Hugó", "Áron", "Buda; Richárd", "Izidor", "Vince", "Bíborka; Vilmos", _
+        Névnapok(4) = New String() {"Hugó", "Áron", "Buda; Richárd", "Izidor", "Vince", "Bíborka; Vilmos", _
                             "Herman", "Dénes", "Erhard", "Zsolt", "Leó; Szaniszló", "Gyula", "Ida", "Tibor", "Anasztázia; Tas", "Csongor", "Rudolf", "Andrea; Ilma", "Emma", "Tivadar", "Konrád", "Csilla; Noémi", "Béla", "György", "Márk", "Ervin", "Zita; Mariann", "Valéria", "Péter", "Kitti; Katalin"}
-        MyArray(5) = New String() {"Fülöp; Jakab", "Zsigmond", "Tímea; Irma", "Mónika; Flórián", _
+        Névnapok(5) = New String() {"Fülöp; Jakab", "Zsigmond", "Tímea; Irma", "Mónika; Flórián", _
                              "Györgyi", "Ivett; Frida", "Gizella", "Mihály", "Gergely", "Ármin; Pálma", "Ferenc", "Pongrác", "Szervác; Imola", "Bonifác", "Szonja; Zsófia", "Mózes; Botond", "Paszkál", "Erik; Alexandra", "Ivó; Milán", "Bernát; Felícia", "Konstantin", "Júlia; Rita", "Dezső", "Eszter; Eliza", "Orbán", "Fülöp; Evelin", "Hella", "Emil; Csanád", "Magdolna", "Janka; Zsanett", "Angéla; Petronella"}
-        MyArray(6) = New String() {"Tünde", "Kármen; Anita", "Klotild", "Bulcsú", "Fatime", "Norbert; Cintia", _
+        Névnapok(6) = New String() {"Tünde", "Kármen; Anita", "Klotild", "Bulcsú", "Fatime", "Norbert; Cintia", _
                              "Róbert", "Medárd", "Félix", "Margit; Gréta", "Banabás", "Villő", "Anett; Antal", "Vazul", "Vid; Jolán", "Jusztin", "Laura; Aida", "Arnold; Levente", "Gyárfás", "Rafael", "Alajos; Leila", "Paulina", "Zoltán", "Iván", "Vilmos", "János; Pál", "László", "Levente; Irén", "Péter; Pál", "Pál"}
-        MyArray(7) = New String() {"Tihamér; Annamária", "Ottó", "Soma; Kornél ", "Ulrik", "Emese; Sarolta", "Csaba", _
+        Névnapok(7) = New String() {"Tihamér; Annamária", "Ottó", "Soma; Kornél ", "Ulrik", "Emese; Sarolta", "Csaba", _
                              "Apollónia", "Ellák", "Lukrécia", "Amália", "Nóra; Lili", "Izabella; Dalma", "Jenő", "Őrs; Stella", "Henrik; Roland", "Valter", "Endre; Elek", "Frigyes", "Emília", "Illés", "Dániel; Daniella", "Magdolna", "Lenke", "Kinga; Kincső", "Jakab; Kristóf", "Anna; Anikó", "Olga; Liliána", "Szabolcs", "Márta; Flóra", "Xénia; Judit", "Oszkár"}
-        MyArray(8) = New String() {"Boglárka", "Lehel", "Hermina", "Domonkos; Dominika", "Krisztina", "Berta; Bettina", _
+        Névnapok(8) = New String() {"Boglárka", "Lehel", "Hermina", "Domonkos; Dominika", "Krisztina", "Berta; Bettina", _
                             "Ibolya", "László", "Emőd", "Lőrinc", "Tiborc; Zsuzsanna", "Klára", "Ipoly", "Marcell", "Mária", "Ábrahám", "Jácint", "Ilona", "Huba", "István", "Sámuel; Hajna", "Menyhért; Mirjam", "Bence", "Bertalan", "Lajos; Patrícia", "Izsó", "Gáspár", "Ágoston", "Beatrix; Erna", "Rózsa", "Erika; Bella"}
-        MyArray(9) = New String() {"Egyed; Egon", "Rebeka; Dorina", "Hilda", "Rozália", "Viktor; Lőrinc", "Zakariás", "Regina", _
+        Névnapok(9) = New String() {"Egyed; Egon", "Rebeka; Dorina", "Hilda", "Rozália", "Viktor; Lőrinc", "Zakariás", "Regina", _
                              "Adrienn; Mária", "Ádám", "Nikolett; Hunor", "Teodóra", "Mária", "Kornél ", "Szeréna; Roxána", "Enikő; Melitta", "Edit", "Zsófia", _
                               "Diána", "Vilhelmina", "Friderika", "Máté; Mirella", "Móric", "Tekla", "Gellért; Mercédesz", "Eufrozina; Kende", "Jusztina", "Adalbert", "Vencel", "Mihály", "Jeromos"}
-        MyArray(10) = New String() {"Malvin", "Petra", "Helga", "Ferenc", "Aurél", "Brúnó; Renáta", "Amália", "Koppány", _
+        Névnapok(10) = New String() {"Malvin", "Petra", "Helga", "Ferenc", "Aurél", "Brúnó; Renáta", "Amália", "Koppány", _
                              "Dénes", "Gedeon", "Brigitta; Gitta", "Miksa", "Ede; Kálmán", "Helén", "Teréz", "Gál", "Hedvig", "Lukács", "Nándor", "Vendel", "Orsolya", "Előd", "Gyöngyi", "Salamon", "Blanka; Bianka", "Dömötör", "Szabina", "Szimonetta; Simon", "Nárcisz", "Alfonz", "Farkas"}
-        MyArray(11) = New String() {"Marianna", "Achilles", "Győző", "Károly", "Imre", "Lénárd", "Rezső", "Zsombor", _
+        Névnapok(11) = New String() {"Marianna", "Achilles", "Győző", "Károly", "Imre", "Lénárd", "Rezső", "Zsombor", _
                             "Tivadar", "Réka", "Márton", "Jónás; Renátó", "Szilvia", "Alíz", "Albert; Lipót", "Ödön", "Hortenzia; Gergő", "Jenő", "Erzsébet; Zsóka", "Jolán", "Olivér", "Cecília", "Kelemen; Klementina", "Emma", "Katalin", "Virág", "Virgil", "Stefánia", "Taksony", "András; Andor"}
-        MyArray(12) = New String() {"Elza", "Melinda; Vivien", "Ferenc; Olívia", "Borbála; Barbara", "Vilma", "Miklós", _
+        Névnapok(12) = New String() {"Elza", "Melinda; Vivien", "Ferenc; Olívia", "Borbála; Barbara", "Vilma", "Miklós", _
                      "Ambrus", "Mária", "Natália", "Judit", "Árpád", "Gabriella", "Luca; Otília", "Szilárda", "Valér", "Etelka; Aletta", "Lázár; Olimpia", "Auguszta", "Viola", "Teofil", "Tamás", "Zénó", "Viktória", "Éva; Ádám", "Eugénia", "István", "János", "Kamilla", "Tamás; Tamara", "Dávid", "Szilveszter"}
 
     End Sub
@@ -139,12 +139,12 @@ Partial Public Class Pult
     Public Sub Mentés()
         Dim i As Integer
         Dim j As Integer
-        Dim Fs_001 As System.IO.FileStream
+        Dim Fájlfolyam As System.IO.FileStream
         Dim Wrt As System.IO.StreamWriter
         ' FileMode.Create truncates any existing file, so every value in the record must be
         ' rewritten here.
-        Fs_001 = New System.IO.FileStream("Data.ini", IO.FileMode.Create, IO.FileAccess.Write)
-        Wrt = New System.IO.StreamWriter(Fs_001)
+        Fájlfolyam = New System.IO.FileStream("Data.ini", IO.FileMode.Create, IO.FileAccess.Write)
+        Wrt = New System.IO.StreamWriter(Fájlfolyam)
         For i = 0 To 17
             Wrt.WriteLine(Lapnév(i))
         Next
@@ -232,7 +232,7 @@ Partial Public Class Pult
         Megjelenítés()
     End Sub
 
-    Private Sub AddIcon(ByVal Namedir As String, ByRef Objektum As PictureBox)
+    Private Sub AddIcon(ByVal Útvonal As String, ByRef Objektum As PictureBox)
         ' Any failure while fetching the icon is ignored, and the button keeps its previous image.
         On Error Resume Next
         Dim ShInf As New SHFILEINFO
@@ -240,7 +240,7 @@ Partial Public Class Pult
         ShInf.szDisplayName = New String(Chr(0), 260)
         ShInf.szTypeName = New String(Chr(0), 80)
         ' SHGFI_ICON makes the shell fill hIcon with a handle to the file's icon.
-        SHGetFileInfo(Namedir, 0, ShInf, System.Runtime.InteropServices.Marshal.SizeOf(ShInf), SHGFI_ICON)
+        SHGetFileInfo(Útvonal, 0, ShInf, System.Runtime.InteropServices.Marshal.SizeOf(ShInf), SHGFI_ICON)
         Objektum.Image = Icon.FromHandle(ShInf.hIcon).ToBitmap
         DestroyIcon(ShInf.hIcon)
     End Sub
@@ -352,7 +352,7 @@ Hiba:
 
         Setup.Show()
     End Sub
-    Public Sub mnuHáttérszín_Click()
+    Public Sub Háttérszín_Választás()
         Dim színKód As Integer
         Dim Custom() As Integer
         ColorDialog1.Color = Setup.PictureBox1.BackColor

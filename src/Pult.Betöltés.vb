@@ -4,33 +4,33 @@ Imports System.Management
 Partial Public Class Pult
     Inherits System.Windows.Forms.Form
 
-    Public Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Public Sub Pult_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Text = App_path
         Height = 327
         DCount = My.Computer.FileSystem.Drives.Count
         ContextMenuStrip1.Enabled = False
 
         Dim i As Integer = 0
-        For Each antiDriveInfo As IO.DriveInfo In My.Computer.FileSystem.Drives
+        For Each Drv As IO.DriveInfo In My.Computer.FileSystem.Drives
             ' Names are stored in the order the drives are enumerated, which is the same order
             ' Drives.Item(x) uses elsewhere.
-            driveNames(i) = antiDriveInfo.Name
+            driveNames(i) = Drv.Name
             i += 1
         Next
 
         ''''''''''''''''''''''''''''''''''''''''''''''''''
         '                   Tömb feltöltés
         ''''''''''''''''''''''''''''''''''''''''''''''''''
-        GMB(0) = Kép0 : GMB(1) = Kép1 : GMB(2) = Kép2 : GMB(3) = Kép3
-        GMB(4) = Kép4 : GMB(5) = Kép5 : GMB(6) = Kép6 : GMB(7) = Kép7
-        GMB(8) = Kép8 : GMB(9) = Kép9 : GMB(10) = Kép10 : GMB(11) = Kép11
-        GMB(12) = Kép12 : GMB(13) = Kép13 : GMB(14) = Kép14 : GMB(15) = Kép15
-        GMB(16) = Kép16 : GMB(17) = Kép17 : GMB(18) = Kép18 : GMB(19) = Kép19
-        GMB(20) = Kép20 : GMB(21) = Kép21 : GMB(22) = Kép22 : GMB(23) = Kép23
-        GMB(24) = Kép24 : GMB(25) = Kép25 : GMB(26) = Kép26 : GMB(27) = Kép27
-        GMB(28) = Kép28 : GMB(29) = Kép29 : GMB(30) = Kép30 : GMB(31) = Kép31
-        GMB(32) = Kép32 : GMB(33) = Kép33 : GMB(34) = Kép34 : GMB(35) = Kép35
-        GMB(36) = Kép36 : GMB(37) = Kép37 : GMB(38) = Kép38
+        Gmb(0) = Kép0 : Gmb(1) = Kép1 : Gmb(2) = Kép2 : Gmb(3) = Kép3
+        Gmb(4) = Kép4 : Gmb(5) = Kép5 : Gmb(6) = Kép6 : Gmb(7) = Kép7
+        Gmb(8) = Kép8 : Gmb(9) = Kép9 : Gmb(10) = Kép10 : Gmb(11) = Kép11
+        Gmb(12) = Kép12 : Gmb(13) = Kép13 : Gmb(14) = Kép14 : Gmb(15) = Kép15
+        Gmb(16) = Kép16 : Gmb(17) = Kép17 : Gmb(18) = Kép18 : Gmb(19) = Kép19
+        Gmb(20) = Kép20 : Gmb(21) = Kép21 : Gmb(22) = Kép22 : Gmb(23) = Kép23
+        Gmb(24) = Kép24 : Gmb(25) = Kép25 : Gmb(26) = Kép26 : Gmb(27) = Kép27
+        Gmb(28) = Kép28 : Gmb(29) = Kép29 : Gmb(30) = Kép30 : Gmb(31) = Kép31
+        Gmb(32) = Kép32 : Gmb(33) = Kép33 : Gmb(34) = Kép34 : Gmb(35) = Kép35
+        Gmb(36) = Kép36 : Gmb(37) = Kép37 : Gmb(38) = Kép38
 
         Teli(0) = Pb0 : Teli(1) = Pb1 : Teli(2) = Pb2 : Teli(3) = Pb3
         Teli(4) = Pb4 : Teli(5) = Pb5 : Teli(6) = Pb6 : Teli(7) = Pb7
@@ -46,7 +46,7 @@ Partial Public Class Pult
 
         ''''''''''''' elõzõként tárolt kép ikon kiürítéses '''''''''''''
         For i = 0 To 12
-            GMB(i).BackgroundImage = Nothing
+            Gmb(i).BackgroundImage = Nothing
             Mh_név(i).Text = ""
         Next
 
@@ -171,12 +171,12 @@ Partial Public Class Pult
             My.Computer.Network.DownloadFile("http://users.example/renbevan/dat/Pult_ver.txt?atw_rnd=168741642", "C:\Pult_ver.txt")
 
             ''' Verzió figyelés
-            Version_2 = Val(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\Pult_ver.txt"))
-            Version_1 = Val(My.Computer.FileSystem.ReadAllText("C:\Pult_ver.txt"))
+            JelenlegiVerzió = Val(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\Pult_ver.txt"))
+            ÚjVerzió = Val(My.Computer.FileSystem.ReadAllText("C:\Pult_ver.txt"))
 
             ' The update form opens only when the downloaded version is strictly higher than the local
             ' one.
-            If Version_1 > Version_2 Then
+            If ÚjVerzió > JelenlegiVerzió Then
                 frmFriss.Show(Me)
             End If
         Catch
@@ -188,7 +188,7 @@ Partial Public Class Pult
 
     Private Sub Emlékeztető()
         Dim Fájl, Dátum As String
-        Dim mr As Boolean = False
+        Dim Elmaradt As Boolean = False
         For Each Fájl In Directory.GetFiles(App_path & "\Reminder\")
             ' Takes the last 15 characters of the path, and the next line keeps the first 11 of
             ' them. That drops a 4-character extension such as ".txt" and leaves the date part of
@@ -201,7 +201,7 @@ Partial Public Class Pult
             ' format, and the ">" test finds past dates only when that format sorts year first.
             ' Option Compare Text makes the comparison case-insensitive.
             If Microsoft.VisualBasic.Left(Now, 11) > Dátum Then
-                mr = True
+                Elmaradt = True
             End If
 
             If Microsoft.VisualBasic.Left(Now, 11) = Dátum Then
@@ -220,7 +220,7 @@ Partial Public Class Pult
         Next
         ' Files dated before today are never deleted here, so this notice returns on every tick
         ' until they are removed.
-        If mr = True Then
+        If Elmaradt = True Then
             Üzenet(1) = Microsoft.VisualBasic.Left(Now, 11)
             Üzenet(2) = "Figyelem elmaradt figyelmeztetések vannak!" & vbCrLf & "Valószínű, hogy ezen a nap(ok)on nem volt bekapcsolva" & " " & "az irányítópult!" & vbCrLf & vbCrLf & "Amíg a listát nem törlöd ki, addig" & " " & "újból megjelenik ez a figyelmeztetés!"
             frmEml.Show()
@@ -236,49 +236,49 @@ Partial Public Class Pult
 
     Private Sub Meghajtó()
         DCount = My.Computer.FileSystem.Drives.Count
-        Dim Method(DCount, 5) As String
+        Dim Típusok(DCount, 5) As String
         Dim Kiértékel(DCount) As Boolean
         Dim Ret As String = ""
         Dim Output(10) As String
-        Dim SumSize, SumSizeF As Double
+        Dim Szabad, Méret As Double
         Dim k, x As Integer
-        Dim Total As Double = 0
+        Dim Telítettség As Double = 0
         Dim Info As String = ""
         Dim nSzabad As Double = 0
         Dim nTotal As Double = 0
 
         For x = 0 To DCount - 1
-            Method(x, 1) = My.Computer.FileSystem.Drives.Item(x).DriveType.ToString
-            SumSizeF = 0
-            SumSize = 0
+            Típusok(x, 1) = My.Computer.FileSystem.Drives.Item(x).DriveType.ToString
+            Méret = 0
+            Szabad = 0
             If My.Computer.FileSystem.Drives.Item(x).IsReady Then
                 ' Byte counts divided by 1024 three times give GiB. A drive that is not ready adds
                 ' 0 to both sums.
-                SumSizeF = My.Computer.FileSystem.Drives.Item(x).TotalSize / 1024 / 1024 / 1024
-                SumSize = My.Computer.FileSystem.Drives.Item(x).AvailableFreeSpace / 1024 / 1024 / 1024
+                Méret = My.Computer.FileSystem.Drives.Item(x).TotalSize / 1024 / 1024 / 1024
+                Szabad = My.Computer.FileSystem.Drives.Item(x).AvailableFreeSpace / 1024 / 1024 / 1024
             End If
 
             ' Only fixed drives count toward the total, so removable, optical and network drives
             ' never affect the bar.
-            If Method(x, 1) = "Fixed" Then
-                nTotal += SumSizeF
-                nSzabad += SumSize
+            If Típusok(x, 1) = "Fixed" Then
+                nTotal += Méret
+                nSzabad += Szabad
             End If
         Next
 
         ' Used percent of all fixed drives together. Example: 500 GB in total with 125 GB free
         ' gives 125 / 5 = 25, so 100 - 25 = 75 %.
-        Total = 100 - (nSzabad / (nTotal / 100))
-        Total = Math.Round(Total, 2)
+        Telítettség = 100 - (nSzabad / (nTotal / 100))
+        Telítettség = Math.Round(Telítettség, 2)
         ' Assigning a Double to the Integer Value rounds to even, so 74.5 shows as 74 on the bar.
         ' The label below keeps the two decimals.
-        ProgressBar1.Value = Total
+        ProgressBar1.Value = Telítettség
 
         ' Slot 13 holds the overall summary that the progress bar tooltip shows. Slots 0–12 belong
         ' to the per-drive bars in Teli.
-        T_teli(13) = Total & " %" & vbCrLf & "Méret = " & Math.Round(nTotal) & " GByte" & vbCrLf & "Szabad = " & Math.Round(nSzabad) & " GByte" & vbCrLf
+        T_teli(13) = Telítettség & " %" & vbCrLf & "Méret = " & Math.Round(nTotal) & " GByte" & vbCrLf & "Szabad = " & Math.Round(nSzabad) & " GByte" & vbCrLf
 
-        Label3.Text = Total & " %"
+        Label3.Text = Telítettség & " %"
     End Sub
 
     Private Sub Drv_counter()
@@ -291,12 +291,12 @@ Partial Public Class Pult
         For x = 0 To Nr(0)
             Drv = My.Computer.FileSystem.Drives.Item(x)
             If Drv.DriveType = IO.DriveType.Fixed Then
-                Ikon = Windi(Drv.Name)
+                Ikon = MerevlemezIkon(Drv.Name)
             Else
                 Ikon = "\Ikon\" & Drv.DriveType.ToString & ".png"
             End If
-            GMB(x).Image = Image.FromFile((App_path & Ikon).Replace("\", IO.Path.DirectorySeparatorChar))
-            GMB(x).Visible = True
+            Gmb(x).Image = Image.FromFile((App_path & Ikon).Replace("\", IO.Path.DirectorySeparatorChar))
+            Gmb(x).Visible = True
             Select Case Drv.DriveType
                 Case IO.DriveType.Fixed : Típus = "Merevlemez"
                 Case IO.DriveType.CDRom : Típus = "CD/DVD meghajtó"
@@ -325,7 +325,7 @@ Partial Public Class Pult
             T_teli(x) = Telítettség & " %" & vbCrLf & Adatok & vbCrLf
         Next
         For x = Nr(0) + 1 To 38
-            GMB(x).Visible = False
+            Gmb(x).Visible = False
             If x <= 12 Then
                 Teli(x).Visible = False
                 Mh_név(x).Text = ""
@@ -444,16 +444,16 @@ Partial Public Class Pult
 
         ' The button grows from 35 to 55, which is 20 pixels. Moving it 10 up and 10 left keeps it
         ' centred on the same spot.
-        GMB(Index).Width = 55
-        GMB(Index).Height = 55
+        Gmb(Index).Width = 55
+        Gmb(Index).Height = 55
 
         Dim x, y As Integer
-        x = GMB(Index).Location.X
-        y = GMB(Index).Location.Y
+        x = Gmb(Index).Location.X
+        y = Gmb(Index).Location.Y
         ' MouseLeave restores the button from this saved location, so the two handlers must stay
         ' paired.
-        old(Index) = GMB(Index).Location
-        GMB(Index).Location = New Point(x - 10, y - 10)
+        old(Index) = Gmb(Index).Location
+        Gmb(Index).Location = New Point(x - 10, y - 10)
     End Sub
 
     Private Sub gmb_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
@@ -464,9 +464,9 @@ Partial Public Class Pult
     Kép35.MouseLeave, Kép36.MouseLeave, Kép37.MouseLeave, Kép38.MouseLeave, Kép0.MouseLeave
 
         Index = sender.tag
-        GMB(Index).Width = 35
-        GMB(Index).Height = 35
-        GMB(Index).Location = old(Index)
+        Gmb(Index).Width = 35
+        Gmb(Index).Height = 35
+        Gmb(Index).Location = old(Index)
     End Sub
 
     Private Sub Gmb_Mousemove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
@@ -482,7 +482,7 @@ Kép36.MouseMove, Kép37.MouseMove, Kép38.MouseMove, Kép0.MouseMove
         If Index > Nr(Lap) Then Exit Sub
 
         ToolTip1.ToolTipTitle = T_title(Index)
-        ToolTip1.SetToolTip(GMB(Index), T_tip(Index)) 'Megjeleníti a Tooltipet.
+        ToolTip1.SetToolTip(Gmb(Index), T_tip(Index)) 'Megjeleníti a Tooltipet.
         Text = Egysor(T_tip(Index))  ' Megjeleníjük a státuszsoron.
     End Sub
 

@@ -50,21 +50,19 @@ Partial Public Class Pult
         ' The first character of the current page title picks which shortcut in C:\CD_Shortcuts is
         ' started. A missing shortcut raises an error that is swallowed, so the menu item then
         ' does nothing.
-        Dim String01 As String = Strings.Left(T_title(Index), 1)
-        String01 = "C:\CD_Shortcuts\" & String01 & "_close"
+        Dim Parancsikon As String = "C:\CD_Shortcuts\" & Strings.Left(T_title(Index), 1) & "_close"
 
         Try
-            Process.Start(String01)
+            Process.Start(Parancsikon)
         Catch
         End Try
     End Sub
     Private Sub mnuCD_Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCD_Open.Click
         ' Same naming rule as mnuCD_Close_Click, with an "_open" suffix.
-        Dim String01 As String = Strings.Left(T_title(Index), 1)
-        String01 = "C:\CD_Shortcuts\" & String01 & "_open"
+        Dim Parancsikon As String = "C:\CD_Shortcuts\" & Strings.Left(T_title(Index), 1) & "_open"
 
         Try
-            Process.Start(String01)
+            Process.Start(Parancsikon)
         Catch
         End Try
     End Sub
@@ -76,7 +74,7 @@ Partial Public Class Pult
 
         Dim prgName(12) As String
         Dim ok As Boolean
-        Dim fájlnévhossz(15) As String, i As Integer
+        Dim verziónév(15) As String, i As Integer
         Dim FILE_NAME As String = ""
 
         prgName(1) = "Microsoft Word"
@@ -93,16 +91,16 @@ Partial Public Class Pult
         prgName(12) = "Netscape Navigator"
 
 
-        fájlnévhossz(7) = "-95"
-        fájlnévhossz(8) = "-97"
-        fájlnévhossz(9) = "-2000"
-        fájlnévhossz(10) = "-XP"
-        fájlnévhossz(11) = "-2003"
-        fájlnévhossz(12) = "-2007"
-        fájlnévhossz(13) = "-2010"
+        verziónév(7) = "-95"
+        verziónév(8) = "-97"
+        verziónév(9) = "-2000"
+        verziónév(10) = "-XP"
+        verziónév(11) = "-2003"
+        verziónév(12) = "-2007"
+        verziónév(13) = "-2010"
 
-        fájlnévhossz(14) = "-20??"
-        fájlnévhossz(15) = "-20??"
+        verziónév(14) = "-20??"
+        verziónév(15) = "-20??"
 
         Prg(1) = "Winword.exe"
         Prg(2) = "Excel.exe"
@@ -142,10 +140,10 @@ Partial Public Class Pult
 
         If Not ok Then Exit Sub
 
-        ' The folder number also indexes fájlnévhossz. Office11 gives "Office -2003" and Office12
+        ' The folder number also indexes verziónév. Office11 gives "Office -2003" and Office12
         ' gives "Office -2007".
-        Lapnév(1) = "Office " & fájlnévhossz(verzió)
-        Oldal(1).Text = "Office " & fájlnévhossz(verzió)
+        Lapnév(1) = "Office " & verziónév(verzió)
+        Oldal(1).Text = "Office " & verziónév(verzió)
 
         ' Nr(1) holds the index of the last filled slot, so -1 marks an empty page and the first
         ' program found goes into slot 0.
@@ -354,9 +352,9 @@ Partial Public Class Pult
         ' Segéd keeps the page-1 targets and names from before the rescan, since Office() restarts
         ' Nr(1) at -1 and overwrites Cél(1, …) and Név(1, …) from slot 0. Its 0..38 bound matches
         ' the slots page 1 holds.
-        Dim Segéd(1, 38) As String, ÖsszesUres As Integer
+        Dim Segéd(1, 38) As String, RégiNr As Integer
 
-        ÖsszesUres = Nr(1)
+        RégiNr = Nr(1)
 
         For i = 0 To Nr(1)
             Segéd(0, i) = Cél(1, i)
@@ -373,14 +371,14 @@ Partial Public Class Pult
             ' buttons appended a second time.
             Nr(1) = -2
             Office()
-            If Nr(1) = -2 Then Nr(1) = ÖsszesUres : Exit Sub
+            If Nr(1) = -2 Then Nr(1) = RégiNr : Exit Sub
 
 
             'Volt-e üres hely?
             Dim HelyCél As String = "", HelyNév As String = ""
             Dim van As Boolean = False
 
-            For i = 0 To ÖsszesUres
+            For i = 0 To RégiNr
                 HelyCél = Segéd(0, i)
                 HelyNév = Segéd(1, i)
 
@@ -485,7 +483,7 @@ Megtelt:
 
         Dim Napja(22) As DateTime
 
-        Dim Ünnep_neve(22) As String
+        Dim Ünnep_leírása(22) As String
         Dim Ünnepelják(22) As String
         Dim Ünkép_helye(22) As String
 
@@ -494,9 +492,9 @@ Megtelt:
         Nap = MaiNap.Day
         Év = MaiNap.Year
 
-        ' Months index MyArray directly while days are zero-based within each month, so 15 March
-        ' reads MyArray(3)(14).
-        lblNévnapok.Text = MyArray(Hó)(Nap - 1)
+        ' Months index Névnapok directly while days are zero-based within each month, so 15 March
+        ' reads Névnapok(3)(14).
+        lblNévnapok.Text = Névnapok(Hó)(Nap - 1)
         lblNap.Text = Hét_Napja()
 
         Napja(0) = Húsvét(Év)
@@ -540,28 +538,28 @@ Megtelt:
         Napja(21) = Téli()
 
 
-        Ünnep_neve(0) = "Húsvét első napja"
-        Ünnep_neve(1) = "Húsvét második napja. Locsolkodás"
-        Ünnep_neve(2) = "Pünkösd: Jézus mennybemenetele után a Szentlélek leszállt az apostolokra."
-        Ünnep_neve(3) = "Jézus mennybemenetének lehetséges időpontja." & vbCrLf & " Pünkösdöt az egyház annak emlékére tartja, hogy Jézus mennybemenetele után a Szentlélek leszállt az apostolokra."
-        Ünnep_neve(4) = "Nagypéntek - Jézus keresztrefeszítése."
-        Ünnep_neve(5) = "Az év első napja"
-        Ünnep_neve(6) = "Az 1848-1849-es forradalom és szabadságharc kezdetének, a modern parlamentáris Magyarország megszületésének napja"
-        Ünnep_neve(7) = "A munka ünnepe és az Európai Unióba történő belépés napja"
-        Ünnep_neve(8) = "Államalapító Szent István ünnepe"
-        Ünnep_neve(9) = "Az aradi vértanúk azok a honvédtisztek, akiket a szabadságharc bukása után az 1848–49-es szabadságharcban játszott szerepük miatt Aradon végeztek ki"
-        Ünnep_neve(10) = "Az 1956. évi forradalom és szabadságharc kezdetének, valamint a Magyar Köztársaság 1989. évi kikiáltásának napja"
-        Ünnep_neve(11) = "Keresztény ünnep, amelyet a katolikus egyházban november 1-jén, más egyházakban más napokon tartanak a valaha élt igaz emberek tiszteletére. A halottak napját előzi meg"
-        Ünnep_neve(12) = "Az ajándékosztó Mikulás eredetileg a katolikus vallású vidékeken Szent Miklósnak, a Lycia római provinciában fekvő Myra püspökének népies alakja"
-        Ünnep_neve(13) = "A karácsony egy keresztény ünnep, amelyen Jézus Krisztus születésére emlékeznek"
-        Ünnep_neve(14) = "Jézus Krisztus születésének napja, a család és a szeretet ünnepe."
-        Ünnep_neve(15) = "Jézus Krisztus születésének napja, a család és a szeretet ünnepe."
-        Ünnep_neve(16) = "Ezen az ünnepen (amelynek vallási eredete az idegen elnevezés elterjedése miatt Magyarországon elhomályosult) a szerelmesek megajándékozzák szerelmüket."
-        Ünnep_neve(17) = "A nőnap a mai virágos, kedveskedős megemlékezéssel szemben munkásmozgalmi eredetű, harcos, a nők egyenjogúságával (munkavállalásával) kapcsolatos demonstratív nap volt."
-        Ünnep_neve(18) = "Az anyák napja világszerte megünnepelt nap, amelyen az anyaságról emlékezünk meg. A különböző országokban más és más napokon ünneplik, Magyarországon május első vasárnapján."
-        Ünnep_neve(19) = "A Gyermeknap a világ sok országában ünnepnap. A Nemzetközi Gyermeknap (általában június 1.) megünneplése Törökországból ered és különösen volt kommunista országokban vált népszerűvé. Magyarországon 1931-től ünneplik (akkor még Gyermek Hétnek hívták), 1950 óta már csak egy napig tart és május utolsó vasárnapján tartják."
-        Ünnep_neve(20) = "A nyári időszámítás kezdete. Hajnali 2 órakor, 3 órára kell állítani az órákat."
-        Ünnep_neve(21) = "A téli időszámítás kezdete. Hajnali 3 órakor, 2 órára kell állítani az órákat."
+        Ünnep_leírása(0) = "Húsvét első napja"
+        Ünnep_leírása(1) = "Húsvét második napja. Locsolkodás"
+        Ünnep_leírása(2) = "Pünkösd: Jézus mennybemenetele után a Szentlélek leszállt az apostolokra."
+        Ünnep_leírása(3) = "Jézus mennybemenetének lehetséges időpontja." & vbCrLf & " Pünkösdöt az egyház annak emlékére tartja, hogy Jézus mennybemenetele után a Szentlélek leszállt az apostolokra."
+        Ünnep_leírása(4) = "Nagypéntek - Jézus keresztrefeszítése."
+        Ünnep_leírása(5) = "Az év első napja"
+        Ünnep_leírása(6) = "Az 1848-1849-es forradalom és szabadságharc kezdetének, a modern parlamentáris Magyarország megszületésének napja"
+        Ünnep_leírása(7) = "A munka ünnepe és az Európai Unióba történő belépés napja"
+        Ünnep_leírása(8) = "Államalapító Szent István ünnepe"
+        Ünnep_leírása(9) = "Az aradi vértanúk azok a honvédtisztek, akiket a szabadságharc bukása után az 1848–49-es szabadságharcban játszott szerepük miatt Aradon végeztek ki"
+        Ünnep_leírása(10) = "Az 1956. évi forradalom és szabadságharc kezdetének, valamint a Magyar Köztársaság 1989. évi kikiáltásának napja"
+        Ünnep_leírása(11) = "Keresztény ünnep, amelyet a katolikus egyházban november 1-jén, más egyházakban más napokon tartanak a valaha élt igaz emberek tiszteletére. A halottak napját előzi meg"
+        Ünnep_leírása(12) = "Az ajándékosztó Mikulás eredetileg a katolikus vallású vidékeken Szent Miklósnak, a Lycia római provinciában fekvő Myra püspökének népies alakja"
+        Ünnep_leírása(13) = "A karácsony egy keresztény ünnep, amelyen Jézus Krisztus születésére emlékeznek"
+        Ünnep_leírása(14) = "Jézus Krisztus születésének napja, a család és a szeretet ünnepe."
+        Ünnep_leírása(15) = "Jézus Krisztus születésének napja, a család és a szeretet ünnepe."
+        Ünnep_leírása(16) = "Ezen az ünnepen (amelynek vallási eredete az idegen elnevezés elterjedése miatt Magyarországon elhomályosult) a szerelmesek megajándékozzák szerelmüket."
+        Ünnep_leírása(17) = "A nőnap a mai virágos, kedveskedős megemlékezéssel szemben munkásmozgalmi eredetű, harcos, a nők egyenjogúságával (munkavállalásával) kapcsolatos demonstratív nap volt."
+        Ünnep_leírása(18) = "Az anyák napja világszerte megünnepelt nap, amelyen az anyaságról emlékezünk meg. A különböző országokban más és más napokon ünneplik, Magyarországon május első vasárnapján."
+        Ünnep_leírása(19) = "A Gyermeknap a világ sok országában ünnepnap. A Nemzetközi Gyermeknap (általában június 1.) megünneplése Törökországból ered és különösen volt kommunista országokban vált népszerűvé. Magyarországon 1931-től ünneplik (akkor még Gyermek Hétnek hívták), 1950 óta már csak egy napig tart és május utolsó vasárnapján tartják."
+        Ünnep_leírása(20) = "A nyári időszámítás kezdete. Hajnali 2 órakor, 3 órára kell állítani az órákat."
+        Ünnep_leírása(21) = "A téli időszámítás kezdete. Hajnali 3 órakor, 2 órára kell állítani az órákat."
         '................................
         Ünnepelják(0) = "Húsvét vasárnap"
         Ünnepelják(1) = "Húsvét hétfő"
@@ -626,8 +624,8 @@ Megtelt:
                 pbÜnnep.Image = Image.FromFile((App_path & "\resources\" & Ünkép_helye(i)).Replace("\", IO.Path.DirectorySeparatorChar))
                 ToolTip1.ToolTipTitle = Ünnepelják(i)
                 ünTitle = Ünnepelják(i)
-                ToolTip1.SetToolTip(pbÜnnep, Ünnep_neve(i))
-                ünString = Ünnep_neve(i)
+                ToolTip1.SetToolTip(pbÜnnep, Ünnep_leírása(i))
+                ünString = Ünnep_leírása(i)
                 Exit For
             Else : pbÜnnep.Visible = False
             End If
@@ -661,8 +659,8 @@ Megtelt:
         ' Counts forward from 1 May to the first Sunday. If 1 May is a Sunday, nap stays at its
         ' default 0 and 1 May itself is returned. Example: 1 May on a Wednesday gives +4, which is
         ' 5 May. The year comes from Now, not from Év.
-        Dim YY As New DateTime(Now.Year, 5, 1)
-        Select Case YY.DayOfWeek
+        Dim Május1 As New DateTime(Now.Year, 5, 1)
+        Select Case Május1.DayOfWeek
             Case DayOfWeek.Monday
                 nap = 6
             Case DayOfWeek.Tuesday
@@ -676,15 +674,15 @@ Megtelt:
             Case DayOfWeek.Saturday
                 nap = 1
         End Select
-        Anyáknapja = YY.AddDays(nap)
+        Anyáknapja = Május1.AddDays(nap)
     End Function
     Public Function Gyereknap()
         ' it's the last sunday of May
         Dim nap As Integer = 0
         ' Counts back from 31 May to the last Sunday of May. If 31 May is a Friday, nap is -5,
         ' giving 26 May; if it is a Sunday, nap stays 0.
-        Dim YY As New DateTime(Now.Year, 5, 31)
-        Select Case YY.DayOfWeek
+        Dim Május31 As New DateTime(Now.Year, 5, 31)
+        Select Case Május31.DayOfWeek
             Case DayOfWeek.Monday
                 nap = -1
             Case DayOfWeek.Tuesday
@@ -698,14 +696,14 @@ Megtelt:
             Case DayOfWeek.Saturday
                 nap = -6
         End Select
-        Return YY.AddDays(nap)
+        Return Május31.AddDays(nap)
     End Function
     Public Function Nyári()
         ' it's the last sunday of March
         Dim nap As Integer = 0
         ' Same backward count from 31 March, giving the last Sunday of March.
-        Dim YY As New DateTime(Now.Year, 3, 31)
-        Select Case YY.DayOfWeek
+        Dim Március31 As New DateTime(Now.Year, 3, 31)
+        Select Case Március31.DayOfWeek
             Case DayOfWeek.Monday
                 nap = -1
             Case DayOfWeek.Tuesday
@@ -719,14 +717,14 @@ Megtelt:
             Case DayOfWeek.Saturday
                 nap = -6
         End Select
-        Return YY.AddDays(nap)
+        Return Március31.AddDays(nap)
     End Function
     Public Function Téli()
         ' it's the last sunday of October
         Dim nap As Integer = 0
         ' Same backward count from 31 October, giving the last Sunday of October.
-        Dim YY As New DateTime(Now.Year, 10, 31)
-        Select Case YY.DayOfWeek
+        Dim Október31 As New DateTime(Now.Year, 10, 31)
+        Select Case Október31.DayOfWeek
             Case DayOfWeek.Monday
                 nap = -1
             Case DayOfWeek.Tuesday
@@ -740,7 +738,7 @@ Megtelt:
             Case DayOfWeek.Saturday
                 nap = -6
         End Select
-        Return YY.AddDays(nap)
+        Return Október31.AddDays(nap)
     End Function
     Private Sub PictureBox4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox4.MouseMove
         ToolTip1.ToolTipTitle = "Le a tálcára"

@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports System.Management
 Imports System.Runtime.InteropServices
-Imports System.io
+Imports System.IO
 Imports System.IO.Ports
 Imports System.Media.SoundPlayer
 Imports System.Drawing.Drawing2D

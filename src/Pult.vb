@@ -148,8 +148,8 @@ ByVal dwTime As Integer, ByVal dwFlags As Integer) As Boolean
     ''' </summary>
     Public Prg(24) As String
 
-    Public Version_1 As Integer
-    Public Version_2 As Integer
+    Public ÚjVerzió As Integer
+    Public JelenlegiVerzió As Integer
 
     Public Sub New()
         InitializeComponent()

@@ -11,7 +11,7 @@ Public Class Setup
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        Pult.mnuHáttérszín_Click()
+        Pult.Háttérszín_Választás()
     End Sub
 
     Private Sub pbCol_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbCol1.Click, pbCol2.Click

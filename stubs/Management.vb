@@ -1,5 +1,5 @@
 ' Stands in for System.Management (WMI), whose Get() throws NotImplementedException under Mono.
-' Only what Form1_Load of Pult and Form1 use: ManagementObjectSearcher(query).Get() and a
+' Only what Pult_Load and Form1_Load use: ManagementObjectSearcher(query).Get() and a
 ' ManagementObject's values by property name, for Win32_OperatingSystem, Win32_Processor and
 ' Win32_BaseBoard. The values are read from this machine (/proc/cpuinfo, /etc/os-release,
 ' /sys/class/dmi/id, /sys/devices/system/cpu, Environment). A fact the machine does not hold, and

@@ -1,4 +1,4 @@
-' Stands in for the update host that Form1_Load of Pult downloads Pult_ver.txt from, which cannot be
+' Stands in for the update host that Pult_Load downloads Pult_ver.txt from, which cannot be
 ' reached here. The program's WebClient is pointed at it as its proxy (http_proxy=http://127.0.0.1:8642),
 ' so requests arrive in absolute form for any host; each GET is answered with the file under this
 ' program's own folder at the request's path (the query is ignored), anything else with 404.

@@ -59,16 +59,16 @@ Public Class HelyettesekTeszt
                Dim újabb As Integer = CInt(Val(szállított)) + 1
                Try
                    VerziótSzolgál(CStr(újabb))
-                   Főablak.Form1_Load(Főablak, EventArgs.Empty)
+                   Főablak.Pult_Load(Főablak, EventArgs.Empty)
                    Dim friss = Application.OpenForms.OfType(Of Global.Pult.frmFriss).Single()
                    Assert.Contains("Új verzió: " & újabb & vbCrLf & "Jelenlegi verzió: " & Val(szállított), friss.lblÜzenet.Text)
                    friss.Close()
                    VerziótSzolgál(szállított)
-                   Főablak.Form1_Load(Főablak, EventArgs.Empty)
+                   Főablak.Pult_Load(Főablak, EventArgs.Empty)
                    Assert.Empty(Application.OpenForms.OfType(Of Global.Pult.frmFriss))
                    ' Sikertelen letöltés (a kiszolgáló 404-et ad): a betöltés hiba nélkül végigfut.
                    File.Delete(Path.Combine(SzerverMappa, "renbevan", "dat", "Pult_ver.txt"))
-                   Főablak.Form1_Load(Főablak, EventArgs.Empty)
+                   Főablak.Pult_Load(Főablak, EventArgs.Empty)
                    Assert.Empty(Application.OpenForms.OfType(Of Global.Pult.frmFriss))
                Finally
                    VerziótSzolgál(szállított)

@@ -58,7 +58,7 @@ Public Class NaptárTeszt
                Dim szöveg = File.ReadAllText(Path.Combine(AppMappa, "v.txt"))
                ' A fájl "<>" sorral kezdődik, így a darabok közül az (n+1). az n. bejegyzés.
                Dim darabok = szöveg.Split({"<>" & vbCrLf}, StringSplitOptions.None)
-               ' A viccek úgy, ahogy indításkor beolvasódnak (a Form1_Load-ot újrafuttató tesztek kétszer olvasnák be).
+               ' A viccek úgy, ahogy indításkor beolvasódnak (a Pult_Load-ot újrafuttató tesztek kétszer olvasnák be).
                ReDim Vicc(2000)
                Vicc_olvas()
                ' Sok rámutatás után a fájl minden bejegyzése (az elsőt is beleértve) előkerül.

@@ -29,7 +29,7 @@ Public Class OfficeTeszt
                OfficeMappa()
                Mezőbe(Főablak, "elsőfutás", True)
                Főablak.Mentés()
-               Főablak.Form1_Load(Főablak, EventArgs.Empty)
+               Főablak.Pult_Load(Főablak, EventArgs.Empty)
                ' A gépen már meglévő (pl. Visio) találatok a két program után jönnek.
                Assert.Equal({"Microsoft Word", "Microsoft Excel"}, Gombnevek(1).Take(2))
                Assert.Equal("Office -2007", Lapnév(1))
