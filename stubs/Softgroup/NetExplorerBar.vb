@@ -222,15 +222,6 @@ Namespace Global.Softgroup.NetExplorerBar
                 _bar = bar
             End Sub
 
-            Default Public Overloads ReadOnly Property Item(ByVal key As String) As ExplorerBarGroup
-                Get
-                    For Each g As ExplorerBarGroup In Me
-                        If g.Key = key Then Return g
-                    Next
-                    Return Nothing
-                End Get
-            End Property
-
             Public Sub AddRange(ByVal groups As ExplorerBarGroup())
                 For Each g As ExplorerBarGroup In groups
                     Add(g)
