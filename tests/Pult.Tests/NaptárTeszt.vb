@@ -27,6 +27,7 @@ Public Class NaptárTeszt
                    Assert.Equal("Csak esemény.", Esemeny.TrimEnd())
                Finally
                    App_path = régi
+                   Mai_esemenyek()
                    Directory.Delete(mappa, True)
                End Try
            End Sub)
